@@ -1,0 +1,355 @@
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' One flag per control type. Once a type's flag is True, pressing again with that type updates
+    ''' the existing control instead of creating another. Nothing in this form sets a flag back to
+    ''' False.
+    ''' </summary>
+    Dim TKAddNewGroup As Boolean
+    Dim TKAddNewButton As Boolean
+    Dim TKAddNewLabel As Boolean
+    Dim TKAddNewTex As Boolean
+    Dim TKAddNewScroll As Boolean
+    Dim TKAddNewCombo As Boolean
+    Dim TKAddNewCheck As Boolean
+    Dim TKAddNewOption As Boolean
+    Dim TKAddNewImage As Boolean
+
+    ''' <summary>
+    ''' Tags count up from 1, and the counter rises only when a new control is created, so each
+    ''' placed control gets a distinct tag.
+    ''' </summary>
+    Dim TKTagCounter As Integer
+    ''' <summary>
+    ''' ThisTag holds the tag of the control placed last, whatever its type. If a group is placed
+    ''' (tag 1) and then a button (tag 2), choosing the group again updates the button.
+    ''' </summary>
+    Dim ThisTag As Integer
+
+#Region "ToolKit"
+    ''' <summary>
+    ''' Validates the inputs, then either places a new control of the chosen type on TForm or, once
+    ''' that type has been placed, moves, resizes and retitles the control tagged ThisTag. Only one
+    ''' message is shown per press, and focus goes to the first field that fails.
+    ''' </summary>
+    Private Sub TKShowCmd_Click(sender As Object, e As EventArgs) Handles TKShowCmd.Click
+        ' Val reads only the leading number and skips blanks, so "12px" gives 12, " 1 2" gives 12,
+        ' and empty or non-numeric text gives 0 and is rejected here. Negative values are not
+        ' rejected. X and Y are never checked, so an empty field places the control at 0.
+        If Val(TKWTXT.Text) = 0 Then
+            MsgBox("Please enter Width . .")
+            TKWTXT.Focus()
+            Exit Sub
+        ElseIf Val(TKHTXT.Text) = 0 Then
+            MsgBox("Please enter Height. .")
+            TKHTXT.Focus()
+            Exit Sub
+        ElseIf Trim(TKNameTXT.Text) = "" Then
+            MsgBox("Please enter Title . .")
+            TKNameTXT.Focus()
+            Exit Sub
+        ElseIf Trim(TKItemsLst.Text) = "" Then
+            MsgBox("Please Select the Parent . .")
+            TKItemsLst.Focus()
+            Exit Sub
+        Else
+            ' Declared as Object, so the property sets in the update loops are late-bound. A
+            ' control without Location, Width, Height or Text would fail at run time, not at
+            ' compile time.
+            Dim ctl As Object
+            If TKFrameO.Checked Then
+                Dim ThisFrame As New GroupBox
+                ' The new control is configured fully before it is added, so it appears on TForm
+                ' already sized and titled.
+                If TKAddNewGroup = False Then
+                    ' Val returns Double, and the implicit narrowing to Integer rounds half to
+                    ' even, so 10.5 becomes 10 and 11.5 becomes 12.
+                    ThisFrame.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisFrame.Width = Val(TKWTXT.Text)
+                    ThisFrame.Height = Val(TKHTXT.Text)
+                    ThisFrame.Text = Trim(TKNameTXT.Text)
+                    ' The counter goes up before ThisTag is copied, so ThisTag always equals the
+                    ' newest tag.
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    ThisFrame.Tag = ThisTag
+                    ThisFrame.Visible = True
+                    TForm.Controls.Add(ThisFrame)
+                    TKAddNewGroup = True
+                Else
+                    ' Only TForm's direct children are searched. A control nested inside another
+                    ' container is never matched.
+                    For Each ctl In TForm.Controls
+                        ' Tag is stored as an Integer and compared through Val, so the match is
+                        ' numeric. At most one control carries a given tag.
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                            ctl.Text = Trim(TKNameTXT.Text)
+                        End If
+                    Next
+                End If
+            ElseIf TKButO.Checked Then
+                Dim ThisBut As New Button
+                If TKAddNewButton = False Then
+                    ThisBut.BringToFront()
+                    ThisBut.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisBut.BringToFront()
+                    ThisBut.Width = Val(TKWTXT.Text)
+                    ThisBut.BringToFront()
+                    ThisBut.Height = Val(TKHTXT.Text)
+                    ThisBut.BringToFront()
+                    ThisBut.Text = Trim(TKNameTXT.Text)
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    ThisBut.BringToFront()
+                    ThisBut.Tag = ThisTag
+                    ThisBut.BringToFront()
+                    ThisBut.Visible = True
+                    ThisBut.BringToFront()
+                    TForm.Controls.Add(ThisBut)
+                    TKAddNewButton = True
+                    ' Called after Controls.Add, this puts the new button on top of the controls
+                    ' already on TForm.
+                    ThisBut.BringToFront()
+                Else
+                    For Each ctl In TForm.Controls
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                            ctl.Text = Trim(TKNameTXT.Text)
+                        End If
+                    Next
+                End If
+            ElseIf TKLabO.Checked Then
+                Dim ThisLab As New Label
+                If TKAddNewLabel = False Then
+                    ThisLab.BringToFront()
+                    ThisLab.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisLab.BringToFront()
+                    ThisLab.Width = Val(TKWTXT.Text)
+                    ThisLab.BringToFront()
+                    ThisLab.Height = Val(TKHTXT.Text)
+                    ThisLab.BringToFront()
+                    ThisLab.Text = Trim(TKNameTXT.Text)
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    ThisLab.BringToFront()
+                    ThisLab.Tag = ThisTag
+                    ThisLab.BringToFront()
+                    ThisLab.Visible = True
+                    ThisLab.BringToFront()
+                    TForm.Controls.Add(ThisLab)
+                    TKAddNewLabel = True
+                    ThisLab.BringToFront()
+                Else
+                    For Each ctl In TForm.Controls
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                            ctl.Text = Trim(TKNameTXT.Text)
+                        End If
+                    Next
+                End If
+            ElseIf TKTexO.Checked Then
+                Dim ThisTex As New TextBox
+                If TKAddNewTex = False Then
+                    ThisTex.BringToFront()
+                    ThisTex.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisTex.BringToFront()
+                    ThisTex.Width = Val(TKWTXT.Text)
+                    ThisTex.BringToFront()
+                    ' A single-line TextBox sizes its own height from its font, so the entered
+                    ' height may not take effect.
+                    ThisTex.Height = Val(TKHTXT.Text)
+                    ThisTex.BringToFront()
+                    ThisTex.Text = Trim(TKNameTXT.Text)
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    ThisTex.BringToFront()
+                    ThisTex.Tag = ThisTag
+                    ThisTex.BringToFront()
+                    ThisTex.Visible = True
+                    ThisTex.BringToFront()
+                    TForm.Controls.Add(ThisTex)
+                    TKAddNewTex = True
+                    ThisTex.BringToFront()
+                Else
+                    For Each ctl In TForm.Controls
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                            ctl.Text = Trim(TKNameTXT.Text)
+                        End If
+                    Next
+                End If
+            ElseIf TKScrollO.Checked Then
+                ' No title is set for a ProgressBar, here or in the update loop.
+                Dim ThisSorll As New ProgressBar
+                If TKAddNewScroll = False Then
+                    ThisSorll.BringToFront()
+                    ThisSorll.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisSorll.BringToFront()
+                    ThisSorll.Width = Val(TKWTXT.Text)
+                    ThisSorll.BringToFront()
+                    ThisSorll.Height = Val(TKHTXT.Text)
+                    ThisSorll.BringToFront()
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    ThisSorll.BringToFront()
+                    ThisSorll.Tag = ThisTag
+                    ThisSorll.BringToFront()
+                    ThisSorll.Visible = True
+                    ThisSorll.BringToFront()
+                    TForm.Controls.Add(ThisSorll)
+                    TKAddNewScroll = True
+                    ThisSorll.BringToFront()
+                Else
+                    For Each ctl In TForm.Controls
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                        End If
+                    Next
+                End If
+            ElseIf TKComboO.Checked Then
+                Dim ThisCom As New ComboBox
+                If TKAddNewCombo = False Then
+                    ThisCom.BringToFront()
+                    ThisCom.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisCom.BringToFront()
+                    ThisCom.Width = Val(TKWTXT.Text)
+                    ThisCom.BringToFront()
+                    ' The default ComboBox style takes its height from the font, so the entered
+                    ' height may not show. As with the ProgressBar, the title is never applied.
+                    ThisCom.Height = Val(TKHTXT.Text)
+                    ThisCom.BringToFront()
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    ThisCom.BringToFront()
+                    ThisCom.Tag = ThisTag
+                    ThisCom.BringToFront()
+                    ThisCom.Visible = True
+                    ThisCom.BringToFront()
+                    TForm.Controls.Add(ThisCom)
+                    TKAddNewCombo = True
+                    ThisCom.BringToFront()
+                Else
+                    For Each ctl In TForm.Controls
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                        End If
+                    Next
+                End If
+            ElseIf TKCheckO.Checked Then
+                Dim ThisCh As New CheckBox
+                If TKAddNewCheck = False Then
+                    ThisCh.BringToFront()
+                    ThisCh.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisCh.BringToFront()
+                    ThisCh.Width = Val(TKWTXT.Text)
+                    ThisCh.BringToFront()
+                    ThisCh.Height = Val(TKHTXT.Text)
+                    ThisCh.BringToFront()
+                    ThisCh.Text = Trim(TKNameTXT.Text)
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    ThisCh.BringToFront()
+                    ThisCh.Tag = ThisTag
+                    ThisCh.BringToFront()
+                    ThisCh.Visible = True
+                    ThisCh.BringToFront()
+                    TForm.Controls.Add(ThisCh)
+                    TKAddNewCheck = True
+                    ThisCh.BringToFront()
+                Else
+                    For Each ctl In TForm.Controls
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                            ctl.Text = Trim(TKNameTXT.Text)
+                        End If
+                    Next
+                End If
+            ElseIf TKOptionO.Checked Then
+                Dim ThisOp As New RadioButton
+                If TKAddNewOption = False Then
+                    ThisOp.BringToFront()
+                    ThisOp.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisOp.BringToFront()
+                    ThisOp.Width = Val(TKWTXT.Text)
+                    ThisOp.BringToFront()
+                    ThisOp.Height = Val(TKHTXT.Text)
+                    ThisOp.BringToFront()
+                    ThisOp.Text = Trim(TKNameTXT.Text)
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    ThisOp.BringToFront()
+                    ThisOp.Tag = ThisTag
+                    ThisOp.BringToFront()
+                    ThisOp.Visible = True
+                    ThisOp.BringToFront()
+                    TForm.Controls.Add(ThisOp)
+                    TKAddNewOption = True
+                    ThisOp.BringToFront()
+                Else
+                    For Each ctl In TForm.Controls
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                            ctl.Text = Trim(TKNameTXT.Text)
+                        End If
+                    Next
+                End If
+            ElseIf TKImageO.Checked Then
+                Dim Thisim As New PictureBox
+                If TKAddNewImage = False Then
+                    Thisim.BringToFront()
+                    Thisim.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    Thisim.BringToFront()
+                    Thisim.Width = Val(TKWTXT.Text)
+                    Thisim.BringToFront()
+                    Thisim.Height = Val(TKHTXT.Text)
+                    Thisim.BringToFront()
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    Thisim.BringToFront()
+                    Thisim.Tag = ThisTag
+                    Thisim.BringToFront()
+                    Thisim.Visible = True
+                    Thisim.BringToFront()
+                    ' An empty PictureBox draws nothing, so the gray fill keeps its placed area
+                    ' visible on the preview.
+                    Thisim.BackColor = Color.Gray
+                    TForm.Controls.Add(Thisim)
+                    TKAddNewImage = True
+                    Thisim.BringToFront()
+                Else
+                    For Each ctl In TForm.Controls
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                        End If
+                    Next
+                End If
+            End If
+            ' This runs after any successful press, whether a control was created or updated.
+            TKDelCmd.Enabled = True
+            TForm.Show()
+        End If
+    End Sub
+
+#End Region
+
+End Class
