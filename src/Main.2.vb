@@ -28,7 +28,7 @@ Partial Public Class Main
 
     ' clustring -----------------------------------------
 
-    Private Sub Button41_Click(sender As Object, e As EventArgs)
+    Private Sub Button41_Click(sender As Object, e As EventArgs) Handles Button41.Click
 
         ' Import lines go through addl and body lines through addc. This split is used the same
         ' way in every snippet.
@@ -67,7 +67,7 @@ Partial Public Class Main
 
     ' metrics ============================================================
 
-    Private Sub Button43_Click(sender As Object, e As EventArgs)
+    Private Sub Button43_Click(sender As Object, e As EventArgs) Handles Button43.Click
 
         Call addl("from sklearn.metrics import mean_absolute_error ")
 
@@ -79,7 +79,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Button44_Click(sender As Object, e As EventArgs)
+    Private Sub Button44_Click(sender As Object, e As EventArgs) Handles Button44.Click
 
         Call addl("from sklearn.metrics import mean_squared_error ")
 
@@ -91,7 +91,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Button45_Click(sender As Object, e As EventArgs)
+    Private Sub Button45_Click(sender As Object, e As EventArgs) Handles Button45.Click
 
         Call addl("from sklearn.metrics import median_absolute_error")
 
@@ -221,7 +221,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Button53_Click(sender As Object, e As EventArgs)
+    Private Sub Button53_Click(sender As Object, e As EventArgs) Handles Button53.Click
 
         Call addl("from sklearn.metrics import classification_report")
 
@@ -235,7 +235,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Button57_Click(sender As Object, e As EventArgs)
+    Private Sub Button57_Click(sender As Object, e As EventArgs) Handles Button57.Click
 
         Call addl("from sklearn.metrics import roc_curve")
 
@@ -253,7 +253,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Button52_Click(sender As Object, e As EventArgs)
+    Private Sub Button52_Click(sender As Object, e As EventArgs) Handles Button52.Click
 
         Call addl("from sklearn.metrics import roc_curve")
         Call addl("from sklearn.metrics import auc")
@@ -270,7 +270,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Button56_Click(sender As Object, e As EventArgs)
+    Private Sub Button56_Click(sender As Object, e As EventArgs) Handles Button56.Click
 
         Call addl("from sklearn.metrics import roc_auc_score")
 
@@ -284,7 +284,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Button55_Click(sender As Object, e As EventArgs)
+    Private Sub Button55_Click(sender As Object, e As EventArgs) Handles Button55.Click
 
         Call addl("from sklearn.metrics import zero_one_loss")
 

@@ -446,6 +446,16 @@ ME22:
     readsectors()
   End Sub
 
+  Sub readsectors()
+    Sectorlst.Items.Clear()
+    For Each dd As String In Directory.GetDirectories(DictFile)
+      ' Folders named "0" are left out of the sector list.
+      If Not FolderName(dd) = "0" Then
+        Sectorlst.Items.Add(FolderName(dd))
+      End If
+    Next
+  End Sub
+
   Private Sub Sectorlst_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles Sectorlst.SelectedIndexChanged
     DELCODE()
     Itemlst.Items.Clear()

@@ -219,6 +219,21 @@ Partial Public Class Main
         AboutBox.ShowDialog()
     End Sub
 
+    Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        appPath = Application.StartupPath
+        DictFile = appPath & "\Data\Code Dictionary"
+        ProjFiles = appPath & "\Data\Projects"
+        ' The sizes are the bounds that readprojs, GetFolder and the project lookups loop to.
+        ReDim AllFiles(100000), Folder1(10000), Folder2(10000), Filess(10000), Parents(10000, 2)
+        cols = {"", "b", "g", "y", "c", "m", "k", "w"}
+
+        chkexistance()
+        Check_Version()
+        readprojs()
+        readsectors()
+        Reset_Keras()
+    End Sub
+
     ''' <summary>
     ''' Any missing folder or file shows the message and End terminates the whole process.
     ''' </summary>

@@ -628,7 +628,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Button115_Click(sender As Object, e As EventArgs)
+    Private Sub Button115_Click(sender As Object, e As EventArgs) Handles Button115.Click
         nlps_pattern.Text = ""
     End Sub
 
@@ -648,7 +648,7 @@ Partial Public Class Main
         End If
 
     End Sub
-    Private Sub Button109_Click(sender As Object, e As EventArgs)
+    Private Sub Button109_Click(sender As Object, e As EventArgs) Handles Button109.Click
         If Val(nlps_alpha.Text) <= 0 Then
             MsgBox("Please Specify a valid Number . . ")
             nlps_alpha.Focus() : Exit Sub

@@ -119,7 +119,7 @@ Partial Public Class Main
         addc("    print(match.span())")
     End Sub
 
-    Private Sub Button116_Click(sender As Object, e As EventArgs)
+    Private Sub Button116_Click(sender As Object, e As EventArgs) Handles Button116.Click
         ' With no box checked the method writes nothing, so the loop is never left with only its
         ' separator line.
         If CheckBox1.Checked = False And CheckBox2.Checked = False And CheckBox3.Checked = False And CheckBox4.Checked = False And CheckBox5.Checked = False And CheckBox6.Checked = False And CheckBox7.Checked = False And CheckBox8.Checked = False Then
@@ -148,7 +148,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub Button117_Click(sender As Object, e As EventArgs)
+    Private Sub Button117_Click(sender As Object, e As EventArgs) Handles Button117.Click
         ' At least one of the two sentence details must be checked before any code is written.
         If CheckBox10.Checked = False And CheckBox9.Checked = False Then
             MsgBox("Please Select at least one item . . ")
@@ -170,7 +170,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub Button118_Click(sender As Object, e As EventArgs)
+    Private Sub Button118_Click(sender As Object, e As EventArgs) Handles Button118.Click
         ' At least one of the three entity details must be checked before any code is written.
         If CheckBox11.Checked = False And CheckBox12.Checked = False And CheckBox13.Checked = False Then
             MsgBox("Please Select at least one item . . ")
@@ -196,7 +196,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub Button119_Click(sender As Object, e As EventArgs)
+    Private Sub Button119_Click(sender As Object, e As EventArgs) Handles Button119.Click
         ' At least one of the three chunk details must be checked before any code is written.
         If CheckBox14.Checked = False And CheckBox15.Checked = False And CheckBox16.Checked = False Then
             MsgBox("Please Select at least one item . . ")
@@ -225,7 +225,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub Button120_Click(sender As Object, e As EventArgs)
+    Private Sub Button120_Click(sender As Object, e As EventArgs) Handles Button120.Click
         ' At least one display style must be checked before any code is written.
         If CheckBox17.Checked = False And CheckBox18.Checked = False Then
             MsgBox("Please Select at least one item . . ")
@@ -251,7 +251,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub Button121_Click(sender As Object, e As EventArgs)
+    Private Sub Button121_Click(sender As Object, e As EventArgs) Handles Button121.Click
         addl("import spacy")
         addl("from spacy.matcher import Matcher")
         addl("nlp = spacy.load('en_core_web_sm')")
@@ -280,7 +280,7 @@ Partial Public Class Main
         addc("    print('----------------------------------------')")
     End Sub
 
-    Private Sub Button122_Click(sender As Object, e As EventArgs)
+    Private Sub Button122_Click(sender As Object, e As EventArgs) Handles Button122.Click
         addl("import spacy")
         addl("from spacy.matcher import PhraseMatcher")
         addl("nlp = spacy.load('en_core_web_sm')")
@@ -317,7 +317,7 @@ Partial Public Class Main
         addc("    print('----------------------------------------')    ")
     End Sub
 
-    Private Sub Button123_Click(sender As Object, e As EventArgs)
+    Private Sub Button123_Click(sender As Object, e As EventArgs) Handles Button123.Click
         addl("import spacy")
         addl("nlp = spacy.load('en_core_web_sm')")
         addc("#-----------------------------")
@@ -336,7 +336,7 @@ Partial Public Class Main
         addc("print(f'Stop word case is {nlp.vocab[this_word].is_stop}')")
     End Sub
 
-    Private Sub Button124_Click(sender As Object, e As EventArgs)
+    Private Sub Button124_Click(sender As Object, e As EventArgs) Handles Button124.Click
         addl("import pandas as pd")
         addl("from sklearn.model_selection import train_test_split")
         addl("from sklearn.feature_extraction.text import TfidfVectorizer")
@@ -354,8 +354,8 @@ Partial Public Class Main
         addc("###############################")
         addc("# STEP 2 : Applying TFIDF Object. .   ")
         addc("")
-        addc("X = df['***']")
-        addc("y = df['***']")
+        addc("X = data['***']")
+        addc("y = data['***']")
         addc("")
         addc("VecModel = TfidfVectorizer()")
         addc("X_Vec = VecModel.fit_transform(X)")
@@ -374,7 +374,7 @@ Partial Public Class Main
         addc("# NOW YOU CAN APPLY YOUR CLASSIFIER . . ")
     End Sub
 
-    Private Sub Button125_Click(sender As Object, e As EventArgs)
+    Private Sub Button125_Click(sender As Object, e As EventArgs) Handles Button125.Click
         addl("import spacy")
         ' The medium model is loaded because the small model ships without static word vectors;
         ' the similarity snippet does the same.
@@ -400,7 +400,7 @@ Partial Public Class Main
         addc("    print('-----------------------------------')")
     End Sub
 
-    Private Sub Button126_Click(sender As Object, e As EventArgs)
+    Private Sub Button126_Click(sender As Object, e As EventArgs) Handles Button126.Click
         addl("import spacy")
         addl("nlp = spacy.load('en_core_web_md')")
         addc("#-----------------------------")
@@ -428,7 +428,7 @@ Partial Public Class Main
         addc("    print('-------------------------------------------')")
     End Sub
 
-    Private Sub Button127_Click(sender As Object, e As EventArgs)
+    Private Sub Button127_Click(sender As Object, e As EventArgs) Handles Button127.Click
         addl("from nltk.sentiment.vader import SentimentIntensityAnalyzer")
         addl("SIA = SentimentIntensityAnalyzer()")
         addc("#-----------------------------")
@@ -447,7 +447,7 @@ Partial Public Class Main
         addc("print(f'Value for Compound is    :  {Values[3]}')")
     End Sub
 
-    Private Sub Button129_Click(sender As Object, e As EventArgs)
+    Private Sub Button129_Click(sender As Object, e As EventArgs) Handles Button129.Click
         If Trim(TextBox2.Text) = "" Then
             MsgBox("Please enter the Data file name . . ")
             TextBox2.Focus()
@@ -534,7 +534,7 @@ Partial Public Class Main
         addc("print('Some random words : ')")
         addc("")
         addc("for i in range(10):")
-        addc("    random_word_id = random.randint(0,len(CVModel.get_feature_names()))")
+        addc("    random_word_id = random.randint(0,len(CVModel.get_feature_names()) - 1)")
         addc("    print(CVModel.get_feature_names()[random_word_id])")
         addc("")
         addc("")

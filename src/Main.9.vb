@@ -16,7 +16,7 @@ Partial Public Class Main
     Friend WithEvents TextBox9 As TextBox
     Friend WithEvents TextBox10 As TextBox
 
-    Private Sub Button128_Click(sender As Object, e As EventArgs)
+    Private Sub Button128_Click(sender As Object, e As EventArgs) Handles Button128.Click
 
         ' All checks run before anything is appended, so a failed check leaves the generated code
         ' untouched.
@@ -103,7 +103,7 @@ Partial Public Class Main
         addc("print('Some random words : ')")
         addc("")
         addc("for i in range(10):")
-        addc("    random_word_id = random.randint(0,len(TFModel.get_feature_names()))")
+        addc("    random_word_id = random.randint(0,len(TFModel.get_feature_names()) - 1)")
         addc("    print(TFModel.get_feature_names()[random_word_id])")
         addc("")
         addc("")
@@ -170,6 +170,22 @@ Partial Public Class Main
         longtx = libtxt.Text & vbCrLf & codetxt.Text
         Clipboard.Clear()
         Clipboard.SetText(longtx)
+    End Sub
+
+    Private Sub deletecmd_Click(sender As Object, e As EventArgs) Handles deletecmd.Click
+        ' The chosen libraries are emptied too, so addl writes the imports again.
+        libtxt.Text = "# Import Libraries"
+        codetxt.Text = "#----------------------------------------------------"
+        Array.Clear(selectedlibraries, 0, selectedlibraries.Length)
+    End Sub
+
+    Private Sub detchk_CheckedChanged(sender As Object, e As EventArgs) Handles detchk.CheckedChanged
+        okdetails = detchk.Checked
+    End Sub
+
+    Private Sub endcmd_Click(sender As Object, e As EventArgs) Handles endcmd.Click
+        'close the program
+        End
     End Sub
 
     Private Sub KRdropcmd_Click(sender As Object, e As EventArgs) Handles KRdropcmd.Click

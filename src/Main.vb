@@ -81,7 +81,7 @@ Partial Public Class Main
     ''' Adds SelectPercentile feature selection. Import lines go through addl and every other line
     ''' through addc, in the order the Python script must run them.
     ''' </summary>
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
 
         addl("from sklearn.feature_selection import SelectPercentile")
         ' Both score functions are imported so switching to f_classif, as the trailing note
@@ -113,7 +113,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
 
         addl("from sklearn.feature_selection import GenericUnivariateSelect")
         addl("from sklearn.feature_selection import chi2 , f_classif ")
@@ -137,7 +137,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         addl("from sklearn.feature_selection import SelectKBest")
         addl("from sklearn.feature_selection import chi2 , f_classif ")
 
@@ -162,7 +162,7 @@ Partial Public Class Main
     ''' The generated SelectFromModel call needs an estimator named thismodel already defined in the
     ''' script.
     ''' </summary>
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         addl("from sklearn.feature_selection import SelectFromModel")
 
         addc("")
@@ -197,7 +197,7 @@ Partial Public Class Main
     '#*****************************************  LINEAR REGRESSION   ********************************************
     '############################################################################################################
 
-    Private Sub Button13_Click(sender As Object, e As EventArgs)
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         ' Each model snippet expects X_train, y_train, X_test and y_test to exist, and writes
         ' y_pred, so adding a second model overwrites the first model's predictions.
         addl("from sklearn.linear_model import LinearRegression")
@@ -231,7 +231,7 @@ Partial Public Class Main
     '#*****************************************  RIDGE REGRESSION   ********************************************
     '############################################################################################################
 
-    Private Sub Button15_Click(sender As Object, e As EventArgs)
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         addl("from sklearn.linear_model import Ridge")
         addc("")
         addc("#----------------------------------------------------")
@@ -274,7 +274,7 @@ Partial Public Class Main
     '#*****************************************  LASSO REGRESSION   ********************************************
     '############################################################################################################
 
-    Private Sub Button16_Click(sender As Object, e As EventArgs)
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         addl("from sklearn.linear_model import Lasso")
         addc("")
         addc("#----------------------------------------------------")
@@ -313,7 +313,7 @@ Partial Public Class Main
     '#*****************************************  SGD Regessor ELASTICNET REGRESSION  ***************************
     '############################################################################################################
 
-    Private Sub Button14_Click(sender As Object, e As EventArgs)
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         addl("from sklearn.linear_model import SGDRegressor")
         addc("")
         addc("#----------------------------------------------------")
@@ -357,7 +357,7 @@ Partial Public Class Main
     '#*****************************************  Random Forest Regressor  ************************************
     '############################################################################################################
 
-    Private Sub Button22_Click(sender As Object, e As EventArgs)
+    Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
         addl("from sklearn.ensemble import RandomForestRegressor")
         addc("")
         addc("#----------------------------------------------------")
@@ -397,7 +397,7 @@ Partial Public Class Main
     '#*****************************************  Gradient Boosting Regressor  ************************************
     '############################################################################################################
 
-    Private Sub Button21_Click(sender As Object, e As EventArgs)
+    Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
         addl("from sklearn.ensemble import GradientBoostingRegressor")
         addc("")
         addc("#----------------------------------------------------")
@@ -438,7 +438,7 @@ Partial Public Class Main
     '#*****************************************  SVR Regressor  **************************************************
     '############################################################################################################
 
-    Private Sub Button20_Click(sender As Object, e As EventArgs)
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         addl("from sklearn.svm import SVR")
         addc("")
         addc("#----------------------------------------------------")
@@ -474,7 +474,7 @@ Partial Public Class Main
     '#*****************************************  DecisionTree Regressor ******************************************
     '############################################################################################################
 
-    Private Sub Button19_Click(sender As Object, e As EventArgs)
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         addl("from sklearn.tree import DecisionTreeRegressor")
         addc("")
         addc("#----------------------------------------------------")
@@ -514,7 +514,7 @@ Partial Public Class Main
     '#*****************************************  MLPRegressor Regressor ******************************************
     '############################################################################################################
 
-    Private Sub Button18_Click(sender As Object, e As EventArgs)
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         addl("from sklearn.neural_network import MLPRegressor")
         addc("")
         addc("#----------------------------------------------------")
@@ -567,7 +567,7 @@ Partial Public Class Main
     '#*****************************************  KNeighborsRegressor  ********************************************
     '############################################################################################################
 
-    Private Sub Button17_Click(sender As Object, e As EventArgs)
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         addl("from sklearn.neighbors import KNeighborsRegressor")
         addc("")
         addc("#----------------------------------------------------")
@@ -606,7 +606,7 @@ Partial Public Class Main
     '#*****************************************  RANDOM FOREST CLASSIFIER  ********************************************
     '############################################################################################################
 
-    Private Sub Button23_Click(sender As Object, e As EventArgs)
+    Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
         addl("from sklearn.ensemble import RandomForestClassifier")
         addc("")
         addc("#----------------------------------------------------")
@@ -651,7 +651,7 @@ Partial Public Class Main
     '#*****************************************  GRADIENT BOOSTING CLASSIFIER  ********************************************
     '############################################################################################################
 
-    Private Sub Button24_Click(sender As Object, e As EventArgs)
+    Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
         addl("from sklearn.ensemble import GradientBoostingClassifier")
         addc("")
         addc("#----------------------------------------------------")
@@ -693,11 +693,11 @@ Partial Public Class Main
     ''' <summary>
     ''' Opens modelsfrm modally; this handler writes nothing to the script itself.
     ''' </summary>
-    Private Sub Button25_Click(sender As Object, e As EventArgs)
+    Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
         modelsfrm.ShowDialog()
     End Sub
 
-    Private Sub Button28_Click(sender As Object, e As EventArgs)
+    Private Sub Button28_Click(sender As Object, e As EventArgs) Handles Button28.Click
         '############################################################################################################
         '#*****************************************  GaussianNB   ********************************************
         '############################################################################################################

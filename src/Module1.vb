@@ -34,7 +34,7 @@ Module Module1
     End Function
     Function FolderName(ByVal f As String)
         ' "C:\data\img" gives "img".
-        Return f.Split("\").Last
+        Return f.Split("\"c, "/"c).Last
     End Function
     Function com(ByVal x As String)
 

@@ -13,6 +13,8 @@ Public Class modelsfrm
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim c = 0
+        ' Entries left from an earlier run are cleared first.
+        clean()
 
         ' Incrementing before storing puts the first checked item in slot 1, which is where the
         ' loops below start. CheckedItems keeps the list order.
@@ -50,8 +52,7 @@ Public Class modelsfrm
 
         addc("")
         addc("#loading models for Voting Classifier")
-        ' This loop stops at the first empty slot. Entries left from an earlier run are cleared
-        ' only by clean(), so call it before reusing the form.
+        ' This loop stops at the first empty slot.
         For i = 1 To 20
             If models(i) = "" Then Exit For
 
