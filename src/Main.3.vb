@@ -361,7 +361,6 @@ Partial Public Class Main
 
       Dim THE12 As Object
       THE12 = My.Computer.FileSystem.OpenTextFileReader(AllFiles(f) & "\0.cod")
-      projectstxt.Text = THE12.ReadLine
       Do While Not THE12.EndOfStream
         Dim xx As Object = THE12.ReadLine
         Dim i As Object
@@ -460,7 +459,7 @@ ME22:
     DELCODE()
     Itemlst.Items.Clear()
 
-    pic.Image = Image.FromFile(DictFile & "\0.jpg")
+    pic.Image = Image.FromFile(Path.GetFullPath(DictFile & "\0.jpg"))
 
     Dim xitems As Object = DictFile & "\" & Sectorlst.Text
     If My.Computer.FileSystem.DirectoryExists(xitems) = False Then Exit Sub
@@ -499,7 +498,7 @@ ME22:
 
     ' The default picture is shown first, so a sample with no picture of its own does not keep the
     ' previous one.
-    pic.Image = Image.FromFile(DictFile & "\0.jpg")
+    pic.Image = Image.FromFile(Path.GetFullPath(DictFile & "\0.jpg"))
 
     ' A .jpg is preferred, and .png is tried only when no .jpg exists.
     Dim xpic As Object = DictFile & "\" & Sectorlst.Text & "\" & Itemlst.Text & "\0.jpg"
@@ -507,7 +506,7 @@ ME22:
       xpic = DictFile & "\" & Sectorlst.Text & "\" & Itemlst.Text & "\0.png"
     End If
     If My.Computer.FileSystem.FileExists(xpic) = False Then Exit Sub
-    pic.Image = Image.FromFile(xpic)
+    pic.Image = Image.FromFile(Path.GetFullPath(xpic))
 
     ' PICCASE is set only after a picture is found, so clicking the picture reveals a file that
     ' exists.

@@ -50,7 +50,7 @@ Partial Public Class Main
 
         If My.Computer.FileSystem.FileExists(FFF) = True Then Else Exit Sub
 
-        pic.Image = Image.FromFile(FFF)
+        pic.Image = Image.FromFile(Path.GetFullPath(FFF))
 
         ' PICCASE becomes 2 only after a picture loaded here, and DELCODE sets it back to 0.
         PICCASE = 2
@@ -156,7 +156,7 @@ Partial Public Class Main
     Sub DELCODE()
         PICCASE = 0
         ctxt.Text = ""
-        pic.Image = Image.FromFile(DictFile & "\0.jpg")
+        pic.Image = Image.FromFile(Path.GetFullPath(DictFile & "\0.jpg"))
     End Sub
 
     Private Sub ProjLst_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ProjLst.SelectedIndexChanged
@@ -290,11 +290,11 @@ pls:
         ' DownloadFile throws if the target exists and overwrite is not requested, so the old copy
         ' is deleted first.
         If My.Computer.FileSystem.FileExists(MNN & "Keys.dll") Then My.Computer.FileSystem.DeleteFile(MNN & "Keys.dll")
-        url = "https://updates.example/mlhelper/0/Software_Version.txt"
+        url = System.Configuration.ConfigurationManager.AppSettings("UpdateServer") & "Software_Version.txt"
         My.Computer.Network.DownloadFile(url, MNN & "Keys.dll")
 
         If My.Computer.FileSystem.FileExists(MNN & "Sizes.dll") Then My.Computer.FileSystem.DeleteFile(MNN & "Sizes.dll")
-        url = "https://updates.example/mlhelper/0/Data_Version.txt"
+        url = System.Configuration.ConfigurationManager.AppSettings("UpdateServer") & "Data_Version.txt"
         My.Computer.Network.DownloadFile(url, MNN & "Sizes.dll")
 
 

@@ -62,13 +62,18 @@ Module UI
         Main.Invoke(steps)
     End Sub
 
-    ''' <summary>Opens the tabs that hold the control, then clicks it.</summary>
-    Sub Click(c As Control)
+    ''' <summary>Opens the tabs that hold the control, as a user does to reach it.</summary>
+    Sub OpenTabs(c As Control)
         Dim p = c.Parent
         Do Until p Is Nothing
             If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = p
             p = p.Parent
         Loop
+    End Sub
+
+    ''' <summary>Opens the tabs that hold the control, then clicks it.</summary>
+    Sub Click(c As Control)
+        OpenTabs(c)
         If TypeOf c Is Button Then
             CType(c, Button).PerformClick()
         Else
