@@ -6,9 +6,9 @@ Public Class DataFileDetails
         addc("#reading data")
 
         If coln = 0 Then
-            addc("data = pd.read_csv('" + fnamelbl.Text + "')")
+            addc("data = pd.read_csv('" + fnamelbl.Text + "' , sep = '" + dtxt.Text + "')")
         Else
-            addc("data = pd.read_csv('" + fnamelbl.Text + "' , skiprows = " & coln & ")")
+            addc("data = pd.read_csv('" + fnamelbl.Text + "' , sep = '" + dtxt.Text + "' , skiprows = " & coln & ")")
         End If
 
 
@@ -82,9 +82,10 @@ Public Class DataFileDetails
         ycmd.Enabled = True
 
 
-        ' The form is hidden rather than closed, so this instance and its cleared state are
-        ' reused.
-        Me.Hide()
+        ' Setting DialogResult hides the dialog rather than closing it, so this instance and its
+        ' cleared state are reused, and it gives the main window back (Hide leaves it disabled
+        ' under Mono).
+        Me.DialogResult = DialogResult.OK
 
     End Sub
     Public Sub checkenable()
@@ -173,6 +174,7 @@ Public Class DataFileDetails
         ' Turning the button off keeps ylst to at most one item, so only Items(0) is read when the
         ' code is written.
         ycmd.Enabled = False
+        listcount.Text = Alllst.Items.Count & " Items"
     End Sub
 
     Private Sub resetcmd_Click(sender As Object, e As EventArgs) Handles resetcmd.Click

@@ -76,6 +76,237 @@ Partial Public Class Main
         DataFileDetails.ShowDialog()
     End Sub
 
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' A cancelled dialog leaves the path as it was.
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then pathtxt.Text = OpenFileDialog1.FileName
+    End Sub
+
+    '############################################################################################################
+    '#*****************************************  SAVED DATA   ********************************************
+    '############################################################################################################
+
+    ''' <summary>
+    ''' Loads one of sklearn's saved datasets into X and y, then prints their shapes.
+    ''' </summary>
+    Sub loaddataset(ByVal loader As String, ByVal data As String)
+        addl("from sklearn.datasets import " & loader)
+
+        addc("")
+        addc("#----------------------------------------------------")
+        addc("#load " & data & " data")
+        addc("")
+        addc(data & " = " & loader & "()")
+        addc("X = " & data & ".data")
+        addc("y = " & data & ".target")
+        printshapes()
+    End Sub
+
+    Sub printshapes()
+        addc("")
+        addc("print('X Data Shape is : ' , X.shape)")
+        addc("print('y Data Shape is : ' , y.shape)")
+        addc("print('---------------------------------------- ')")
+    End Sub
+
+    Private Sub iriscmd_Click(sender As Object, e As EventArgs) Handles iriscmd.Click
+        loaddataset("load_iris", "IrisData")
+    End Sub
+
+    Private Sub bostoncmd_Click(sender As Object, e As EventArgs) Handles bostoncmd.Click
+        loaddataset("load_boston", "BostonData")
+    End Sub
+
+    Private Sub breastcmd_Click(sender As Object, e As EventArgs) Handles breastcmd.Click
+        loaddataset("load_breast_cancer", "BreastData")
+    End Sub
+
+    Private Sub diabetescmd_Click(sender As Object, e As EventArgs) Handles diabetescmd.Click
+        loaddataset("load_diabetes", "DiabetesData")
+    End Sub
+
+    Private Sub digitscmd_Click(sender As Object, e As EventArgs) Handles digitscmd.Click
+        loaddataset("load_digits", "DigitsData")
+    End Sub
+
+    Private Sub winecmd_Click(sender As Object, e As EventArgs) Handles winecmd.Click
+        loaddataset("load_wine", "WineData")
+    End Sub
+
+    Private Sub regcmd_Click(sender As Object, e As EventArgs) Handles regcmd.Click
+        addl("from sklearn.datasets import make_regression")
+
+        addc("")
+        addc("#----------------------------------------------------")
+        addc("#making regression data")
+        addc("")
+        addc("X, y = make_regression(n_samples=1000, n_features=10, noise=0.5, shuffle=True, random_state=33)")
+        printshapes()
+    End Sub
+
+    Private Sub classcmd_Click(sender As Object, e As EventArgs) Handles classcmd.Click
+        addl("from sklearn.datasets import make_classification")
+
+        addc("")
+        addc("#----------------------------------------------------")
+        addc("#making classification data")
+        addc("")
+        addc("X, y = make_classification(n_samples=1000, n_features=10, n_classes=2, shuffle=True, random_state=33)")
+        printshapes()
+    End Sub
+
+    '############################################################################################################
+    '#*****************************************  DATA CLEANING   ********************************************
+    '############################################################################################################
+
+    Private Sub missingvaluecmd_Click(sender As Object, e As EventArgs) Handles missingvaluecmd.Click
+        If Trim(missingvaluelst.Text) = "" Then
+            MsgBox("Please select the Strategy . . ")
+            missingvaluelst.Focus()
+            Exit Sub
+        End If
+
+        addl("import numpy as np")
+        addl("from sklearn.impute import SimpleImputer")
+
+        addc("")
+        addc("#----------------------------------------------------")
+        addc("#Cleaning data")
+        If okdetails Then
+            addc("")
+            addc("'''")
+            addc("impute.SimpleImputer(missing_values=nan, strategy='mean', fill_value=None, verbose=0, copy=True)")
+            addc("'''")
+        End If
+        addc("")
+        addc("ImputedModule = SimpleImputer(missing_values = " & missingvaluetxt.Text & ", strategy ='" & missingvaluelst.Text & "')")
+        addc("ImputedX = ImputedModule.fit(X)")
+        addc("X = ImputedX.transform(X)")
+        If okdetails Then
+            addc("")
+            addc("#X Data")
+            addc("#print('X Data is \n' , X[:10])")
+        End If
+    End Sub
+
+    '############################################################################################################
+    '#*****************************************  SCALING   ********************************************
+    '############################################################################################################
+
+    ''' <summary>
+    ''' Writes one transformer of sklearn.preprocessing with the given settings, fitted on X and
+    ''' applied to it.
+    ''' </summary>
+    Sub scaling(ByVal name As String, ByVal title As String, ByVal settings As String)
+        addl("from sklearn.preprocessing import " & name)
+
+        addc("")
+        addc("#----------------------------------------------------")
+        addc("#" & title & " for Data")
+        If okdetails Then
+            addc("")
+            addc("'''")
+            addc("sklearn.preprocessing." & name & "(" & settings & ")")
+            addc("'''")
+        End If
+        addc("")
+        addc("scaler = " & name & "(" & settings & ")")
+        addc("X = scaler.fit_transform(X)")
+        If okdetails Then
+            addc("")
+            addc("#showing data")
+            addc("#print('X \n' , X[:10])")
+        End If
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        scaling("StandardScaler", "Standard Scaler", "copy=True, with_mean=True, with_std=True")
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        scaling("MinMaxScaler", "MinMaxScaler", "copy=True, feature_range=(0, 1)")
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        ' Normalizer scales each row, not each column, to unit norm.
+        scaling("Normalizer", "Normalizing", "copy=True, norm='l2'")
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        scaling("Binarizer", "Binarizing", "threshold = 1.0")
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        scaling("FunctionTransformer", "Function Transforming", "func = lambda x: x**2, validate = True")
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        scaling("MaxAbsScaler", "MaxAbsScaler", "copy=True")
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        scaling("PolynomialFeatures", "Polynomial the Data", "degree = 2, include_bias = True, interaction_only = False")
+    End Sub
+
+    '############################################################################################################
+    '#*****************************************  SPLITTING   ********************************************
+    '############################################################################################################
+
+    Private Sub splitcmd_Click(sender As Object, e As EventArgs) Handles splitcmd.Click
+        addl("from sklearn.model_selection import train_test_split")
+
+        addc("")
+        addc("#----------------------------------------------------")
+        addc("#Splitting data")
+        addc("")
+        ' X_train, X_test, y_train and y_test are the names every model snippet reads.
+        addc("X_train, X_test, y_train, y_test = train_test_split(X, y, test_size=" & Val(testsizetxt.Text) & ", random_state=" & Val(randomstatetxt.Text) & ", shuffle =" & shufflechk.Checked & ")")
+        If okdetails Then
+            addc("")
+            addc("#Splitted Data")
+            addc("#print('X_train shape is ' , X_train.shape)")
+            addc("#print('X_test shape is ' , X_test.shape)")
+            addc("#print('y_train shape is ' , y_train.shape)")
+            addc("#print('y_test shape is ' , y_test.shape)")
+        End If
+    End Sub
+
+    Private Sub TrackBar1_ValueChanged(sender As Object, e As EventArgs) Handles TrackBar1.ValueChanged
+        ' The bar runs from 0 to 100, so 33 gives a test size of 0.33.
+        testsizetxt.Text = TrackBar1.Value / 100
+    End Sub
+
+    Private Sub kfoldscmd_Click(sender As Object, e As EventArgs) Handles kfoldscmd.Click
+        addl("from sklearn.model_selection import KFold")
+
+        addc("")
+        addc("#----------------------------------------------------")
+        addc("#KFold Splitting data")
+        addc("")
+        addc("kf = KFold(n_splits=" & Val(kfoldssplittxt.Text) & ", random_state=" & Val(kfoldsrandomtxt.Text) & ", shuffle =" & kfoldschk.Checked & ")")
+        addc("")
+        addc("#KFold Data")
+        ' Each pass leaves the last split in X_train, X_test, y_train and y_test.
+        addc("for train_index, test_index in kf.split(X):")
+        If okdetails Then
+            addc("    #print('Train Data is : \n', train_index)")
+            addc("    #print('Test Data is  : \n', test_index)")
+            addc("    #print('-------------------------------')")
+        End If
+        addc("    X_train, X_test = X[train_index], X[test_index]")
+        addc("    y_train, y_test = y[train_index], y[test_index]")
+        If okdetails Then
+            addc("    #print('X_train Shape is  ' , X_train.shape)")
+            addc("    #print('X_test Shape is  ' , X_test.shape)")
+            addc("    #print('y_train Shape is ' ,y_train.shape)")
+            addc("    #print('y_test Shape is ' , y_test.shape)")
+            addc("    #print('========================================')")
+        End If
+    End Sub
+
+    Private Sub TrackBar2_ValueChanged(sender As Object, e As EventArgs) Handles TrackBar2.ValueChanged
+        kfoldssplittxt.Text = TrackBar2.Value
+    End Sub
+
 
     ''' <summary>
     ''' Adds SelectPercentile feature selection. Import lines go through addl and every other line

@@ -23,9 +23,10 @@ Public Class modelsfrm
             models(c) = item_.ToString
         Next
 
-        ' With nothing ticked, the dialog closes without emitting any lines.
+        ' With nothing ticked, the dialog closes without emitting any lines. Setting DialogResult
+        ' hides it and gives the main window back (Hide leaves it disabled under Mono).
         If c = 0 Then
-            Me.Hide()
+            Me.DialogResult = DialogResult.OK
             Exit Sub
         End If
 
@@ -182,7 +183,7 @@ Public Class modelsfrm
             addc("#print('Predicted Value for VotingClassifierModel is : ' , y_pred[:10])")
         End If
 
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
     ''' <summary>
     ''' Empties all 21 slots, including the unused slot 0, so the next selection starts from a blank
