@@ -65,6 +65,167 @@ Partial Public Class Main
 
     End Sub
 
+    Private Sub Button37_Click(sender As Object, e As EventArgs) Handles Button37.Click
+
+        Call addl("from sklearn.cluster import KMeans")
+
+        Call addc("")
+        Call addc("#----------------------------------------------------")
+        Call addc("#Applying KMeans Model ")
+        If okdetails Then
+            Call addc("")
+            Call addc("'''")
+            Call addc("sklearn.cluster.KMeans(n_clusters=8, init='k-means++', n_init=10, max_iter=300, tol=0.0001,")
+            Call addc("                       verbose=0, random_state=None, copy_x=True, algorithm='auto')")
+            Call addc("'''")
+        End If
+        Call addc("")
+        Call addc("KMeansModel = KMeans(n_clusters=5,init='k-means++', random_state=33,algorithm= 'auto') # algorithm can be full , elkan")
+        Call addc("KMeansModel.fit(X_train)")
+        If okdetails Then
+            Call addc("")
+            Call addc("#Calculating Details")
+            Call addc("#print('KMeansModel Train Score is : ' , KMeansModel.score(X_train))")
+            Call addc("#print('KMeansModel Test Score is : ' , KMeansModel.score(X_test))")
+            Call addc("#print('KMeansModel centers are : ' , KMeansModel.cluster_centers_)")
+            Call addc("#print('KMeansModel labels are : ' , KMeansModel.labels_)")
+            Call addc("#print('KMeansModel intertia is : ' , KMeansModel.inertia_)")
+            Call addc("#print('----------------------------------------------------')")
+        End If
+        Call addc("")
+        Call addc("#Calculating Prediction")
+        Call addc("y_pred = KMeansModel.predict(X_test)")
+        If okdetails Then Call addc("#print('Predicted Value for KMeansModel is : ' , y_pred[:10])")
+
+    End Sub
+
+    Private Sub Button38_Click(sender As Object, e As EventArgs) Handles Button38.Click
+
+        Call addl("from sklearn.decomposition import PCA")
+
+        Call addc("")
+        Call addc("#----------------------------------------------------")
+        Call addc("#Applying PCA Model ")
+        If okdetails Then
+            Call addc("")
+            Call addc("'''")
+            Call addc("sklearn.decomposition.PCA(n_components=None, copy=True, whiten=False, svd_solver='auto', tol=0.0,")
+            Call addc("                          iterated_power='auto', random_state=None)")
+            Call addc("'''")
+        End If
+        Call addc("")
+        Call addc("PCAModel = PCA(n_components=3, svd_solver='auto', random_state=33) # svd_solver can be full, arpack, randomized")
+        Call addc("PCAModel.fit(X_train)")
+        If okdetails Then
+            Call addc("")
+            Call addc("#Calculating Details")
+            Call addc("#print('PCAModel Train Score is : ' , PCAModel.score(X_train))")
+            Call addc("#print('PCAModel No. of components is : ' , PCAModel.components_)")
+            Call addc("#print('PCAModel Explained Variance is : ' , PCAModel.explained_variance_)")
+            Call addc("#print('PCAModel Explained Variance ratio is : ' , PCAModel.explained_variance_ratio_)")
+            Call addc("#print('----------------------------------------------------')")
+        End If
+        Call addc("")
+        Call addc("#Calculating Transformed Data")
+        Call addc("X_train_PCA = PCAModel.transform(X_train)")
+        Call addc("X_test_PCA = PCAModel.transform(X_test)")
+        If okdetails Then Call addc("#print('X_train_PCA shape is : ' , X_train_PCA.shape)")
+
+    End Sub
+
+    Private Sub Button39_Click(sender As Object, e As EventArgs) Handles Button39.Click
+
+        Call addl("from sklearn.cluster import AgglomerativeClustering")
+
+        Call addc("")
+        Call addc("#----------------------------------------------------")
+        Call addc("#Applying AggClustering Model ")
+        If okdetails Then
+            Call addc("")
+            Call addc("'''")
+            Call addc("sklearn.cluster.AgglomerativeClustering(n_clusters=2, affinity='euclidean', memory=None, connectivity=None,")
+            Call addc("                                        compute_full_tree='auto', linkage='ward', pooling_func='deprecated')")
+            Call addc("'''")
+        End If
+        Call addc("")
+        Call addc("AggClusteringModel = AgglomerativeClustering(n_clusters=5,affinity='euclidean',linkage='ward') # linkage can be complete, average, single")
+        ' As with DBSCAN, the train and test labels come from two separate fit_predict calls.
+        Call addc("y_pred_train = AggClusteringModel.fit_predict(X_train)")
+        Call addc("y_pred_test = AggClusteringModel.fit_predict(X_test)")
+        If okdetails Then
+            Call addc("")
+            Call addc("#Calculating Details")
+            Call addc("#print('AggClusteringModel Train data are : ' ,y_pred_train)")
+            Call addc("#print('AggClusteringModel Test data are : ' ,y_pred_test)")
+            Call addc("#print('----------------------------------------------------')")
+        End If
+
+    End Sub
+
+    Private Sub Button40_Click(sender As Object, e As EventArgs) Handles Button40.Click
+
+        Call addl("from sklearn.neighbors import NearestNeighbors")
+
+        Call addc("")
+        Call addc("#----------------------------------------------------")
+        Call addc("#Applying NearestNeighbors Model ")
+        If okdetails Then
+            Call addc("")
+            Call addc("'''")
+            Call addc("sklearn.neighbors.NearestNeighbors(n_neighbors=5, radius=1.0, algorithm='auto', leaf_size=30,")
+            Call addc("                                   metric='minkowski', p=2, metric_params=None, n_jobs=None)")
+            Call addc("'''")
+        End If
+        Call addc("")
+        Call addc("NearestNeighborsModel = NearestNeighbors(n_neighbors=4,radius=1.0,algorithm='auto') # algorithm can be ball_tree, kd_tree, brute")
+        Call addc("NearestNeighborsModel.fit(X_train)")
+        Call addc("")
+        Call addc("#Calculating Neighbors")
+        Call addc("distances, indices = NearestNeighborsModel.kneighbors(X_test)")
+        If okdetails Then
+            Call addc("")
+            Call addc("#Calculating Details")
+            Call addc("#print('NearestNeighborsModel Kneighbors are : ' , indices[:10])")
+            Call addc("#print('NearestNeighborsModel Kneighbors distances are : ' , distances[:10])")
+            Call addc("#print('----------------------------------------------------')")
+        End If
+
+    End Sub
+
+    Private Sub Button42_Click(sender As Object, e As EventArgs) Handles Button42.Click
+
+        Call addl("from sklearn.cluster import MiniBatchKMeans")
+
+        Call addc("")
+        Call addc("#----------------------------------------------------")
+        Call addc("#Applying MiniBatchKMeans Model ")
+        If okdetails Then
+            Call addc("")
+            Call addc("'''")
+            Call addc("sklearn.cluster.MiniBatchKMeans(n_clusters=8, init='k-means++', max_iter=100, batch_size=100,")
+            Call addc("                                verbose=0, compute_labels=True, random_state=None, tol=0.0,")
+            Call addc("                                max_no_improvement=10, init_size=None, n_init=3, reassignment_ratio=0.01)")
+            Call addc("'''")
+        End If
+        Call addc("")
+        Call addc("MiniBatchKMeansModel = MiniBatchKMeans(n_clusters=5,batch_size=50,init='k-means++',random_state=33)")
+        Call addc("MiniBatchKMeansModel.fit(X_train)")
+        If okdetails Then
+            Call addc("")
+            Call addc("#Calculating Details")
+            Call addc("#print('MiniBatchKMeansModel Train Score is : ' , MiniBatchKMeansModel.score(X_train))")
+            Call addc("#print('MiniBatchKMeansModel Test Score is : ' , MiniBatchKMeansModel.score(X_test))")
+            Call addc("#print('MiniBatchKMeansModel centers are : ' , MiniBatchKMeansModel.cluster_centers_)")
+            Call addc("#print('MiniBatchKMeansModel labels are : ' , MiniBatchKMeansModel.labels_)")
+            Call addc("#print('----------------------------------------------------')")
+        End If
+        Call addc("")
+        Call addc("#Calculating Prediction")
+        Call addc("y_pred = MiniBatchKMeansModel.predict(X_test)")
+        If okdetails Then Call addc("#print('Predicted Value for MiniBatchKMeansModel is : ' , y_pred[:10])")
+
+    End Sub
+
     ' metrics ============================================================
 
     Private Sub Button43_Click(sender As Object, e As EventArgs) Handles Button43.Click

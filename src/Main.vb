@@ -966,5 +966,95 @@ Partial Public Class Main
         End If
     End Sub
 
+    ''' <summary>
+    ''' Writes one classifier as the Class. tab's models are written: the import, the signature
+    ''' block, the model fitted on X_train and y_train, the score lines, y_pred and, where the model
+    ''' has predict_proba, y_pred_prob.
+    ''' </summary>
+    Sub classifier(ByVal library As String, ByVal name As String, ByVal settings As String, ByVal signature As String, ByVal proba As Boolean)
+        Dim model As String = name & "Model"
+        addl("from " & library & " import " & name)
+        addc("")
+        addc("#----------------------------------------------------")
+        addc("#Applying " & name & " Model ")
+        If okdetails Then
+            addc("")
+            addc("'''")
+            addc(library & "." & name & "(" & signature & ")")
+            addc("'''")
+        End If
+        addc("")
+        addc(model & " = " & name & "(" & settings & ")")
+        addc(model & ".fit(X_train, y_train)")
+        If okdetails Then
+            addc("")
+            addc("#Calculating Details")
+            addc("#print('" & model & " Train Score is : ' , " & model & ".score(X_train, y_train))")
+            addc("#print('" & model & " Test Score is : ' , " & model & ".score(X_test, y_test))")
+            addc("#print('----------------------------------------------------')")
+        End If
+
+        addc("")
+        addc("#Calculating Prediction")
+        addc("y_pred = " & model & ".predict(X_test)")
+        If proba Then addc("y_pred_prob = " & model & ".predict_proba(X_test)")
+        If okdetails Then
+            addc("#print('Predicted Value for " & model & " is : ' , y_pred[:10])")
+            If proba Then addc("#print('Prediction Probabilities Value for " & model & " is : ' , y_pred_prob[:10])")
+        End If
+    End Sub
+
+    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
+        classifier("sklearn.naive_bayes", "BernoulliNB", "alpha = 0.1",
+                   "alpha=1.0, binarize=0.0, fit_prior=True, class_prior=None", True)
+    End Sub
+
+    Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
+        classifier("sklearn.naive_bayes", "MultinomialNB", "alpha = 0.1",
+                   "alpha=1.0, fit_prior=True, class_prior=None", True)
+    End Sub
+
+    Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
+        classifier("sklearn.linear_model", "LogisticRegression", "solver='lbfgs', multi_class='multinomial',random_state=33",
+                   "penalty='l2', dual=False, tol=0.0001, C=1.0, fit_intercept=True, intercept_scaling=1, class_weight=None, random_state=None, solver='lbfgs', max_iter=100, multi_class='auto', verbose=0, warm_start=False, n_jobs=None", True)
+    End Sub
+
+    Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
+        ' loss='log' makes it a logistic regression, which has predict_proba.
+        classifier("sklearn.linear_model", "SGDClassifier", "loss='log', penalty='l2', max_iter=10000, tol=1e-5, random_state=33",
+                   "loss='hinge', penalty='l2', alpha=0.0001, l1_ratio=0.15, fit_intercept=True, max_iter=1000, tol=0.001, shuffle=True, verbose=0, epsilon=0.1, n_jobs=None, random_state=None, learning_rate='optimal', eta0=0.0, power_t=0.5, early_stopping=False, validation_fraction=0.1, n_iter_no_change=5, class_weight=None, warm_start=False, average=False", True)
+    End Sub
+
+    Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
+        classifier("sklearn.discriminant_analysis", "QuadraticDiscriminantAnalysis", "",
+                   "priors=None, reg_param=0.0, store_covariance=False, tol=0.0001", True)
+    End Sub
+
+    Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
+        classifier("sklearn.discriminant_analysis", "LinearDiscriminantAnalysis", "n_components=3 ,solver='svd'",
+                   "solver='svd', shrinkage=None, priors=None, n_components=None, store_covariance=False, tol=0.0001", True)
+    End Sub
+
+    Private Sub Button33_Click(sender As Object, e As EventArgs) Handles Button33.Click
+        classifier("sklearn.tree", "DecisionTreeClassifier", "criterion = 'entropy',max_depth=3,random_state = 33",
+                   "criterion='gini', splitter='best', max_depth=None, min_samples_split=2, min_samples_leaf=1, min_weight_fraction_leaf=0.0, max_features=None, random_state=None, max_leaf_nodes=None, min_impurity_decrease=0.0, class_weight=None", True)
+    End Sub
+
+    Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
+        ' Without probability=True, SVC has no predict_proba.
+        classifier("sklearn.svm", "SVC", "kernel = 'rbf', random_state = 33,C = 0.9,degree = 5",
+                   "C=1.0, kernel='rbf', degree=3, gamma='scale', coef0=0.0, shrinking=True, probability=False, tol=0.001, cache_size=200, class_weight=None, verbose=False, max_iter=-1, decision_function_shape='ovr', random_state=None", False)
+    End Sub
+
+    Private Sub Button35_Click(sender As Object, e As EventArgs) Handles Button35.Click
+        classifier("sklearn.neural_network", "MLPClassifier", "solver='lbfgs',hidden_layer_sizes=(100, 3),learning_rate='constant',activation='tanh',random_state=33",
+                   "hidden_layer_sizes=(100,), activation='relu', solver='adam', alpha=0.0001, batch_size='auto', learning_rate='constant', learning_rate_init=0.001, power_t=0.5, max_iter=200, shuffle=True, random_state=None, tol=0.0001, verbose=False, warm_start=False, momentum=0.9, early_stopping=False, validation_fraction=0.1", True)
+    End Sub
+
+    Private Sub Button36_Click(sender As Object, e As EventArgs) Handles Button36.Click
+        classifier("sklearn.neighbors", "KNeighborsClassifier", "n_neighbors= 4 , weights ='uniform', algorithm='auto'",
+                   "n_neighbors=5, weights='uniform', algorithm='auto', leaf_size=30, p=2, metric='minkowski', metric_params=None, n_jobs=None", True)
+    End Sub
+
 
 End Class
