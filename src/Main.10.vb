@@ -12,6 +12,7 @@ Partial Public Class Main
     Dim TKAddNewTex As Boolean
     Dim TKAddNewScroll As Boolean
     Dim TKAddNewCombo As Boolean
+    Dim TKAddNewList As Boolean
     Dim TKAddNewCheck As Boolean
     Dim TKAddNewOption As Boolean
     Dim TKAddNewImage As Boolean
@@ -240,6 +241,29 @@ Partial Public Class Main
                     TForm.Controls.Add(ThisCom)
                     TKAddNewCombo = True
                     ThisCom.BringToFront()
+                Else
+                    For Each ctl In TForm.Controls
+                        If Val(ctl.Tag) = ThisTag Then
+                            ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                            ctl.Width = Val(TKWTXT.Text)
+                            ctl.Height = Val(TKHTXT.Text)
+                        End If
+                    Next
+                End If
+            ElseIf TKListO.Checked Then
+                ' As with the ComboBox, the title is never applied.
+                Dim ThisLst As New ListBox
+                If TKAddNewList = False Then
+                    ThisLst.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisLst.Width = Val(TKWTXT.Text)
+                    ThisLst.Height = Val(TKHTXT.Text)
+                    TKTagCounter += 1
+                    ThisTag = TKTagCounter
+                    ThisLst.Tag = ThisTag
+                    ThisLst.Visible = True
+                    TForm.Controls.Add(ThisLst)
+                    TKAddNewList = True
+                    ThisLst.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
                         If Val(ctl.Tag) = ThisTag Then

@@ -9,6 +9,7 @@ Partial Public Class Main
     Private TKScrollCounter As Integer
     Private TKTextCounter As Integer
     Private TKComboCounter As Integer
+    Private TKListCounter As Integer
     Private TKLabelCounter As Integer
     Private TKCheckCounter As Integer
     Private TKOptionCounter As Integer
@@ -80,6 +81,15 @@ Partial Public Class Main
                 If Val(QQ.Tag) = ThisTag Then
                     QQ.visible = False
                     TKAddNewCombo = False
+                End If
+            Next
+
+        ElseIf TKListO.Checked = True Then
+
+            For Each QQ In TForm.Controls
+                If Val(QQ.Tag) = ThisTag Then
+                    QQ.visible = False
+                    TKAddNewList = False
                 End If
             Next
 
@@ -272,6 +282,25 @@ Partial Public Class Main
 
                 TKItemsLst.Items.Add(ThisCombo)
                 TKAddNewCombo = False
+
+                '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+            ElseIf TKListO.Checked = True Then
+
+                TKListCounter = TKListCounter + 1
+                Dim ThisListBox As String = "ThisListBox" & TKListCounter
+
+                Call addc("")
+                Call addc("# Adding ListBox . . ")
+                Call addc(ThisListBox & "=t.Listbox(" & Trim(TKItemsLst.Text) & ")")
+                ' Like the ComboBox, the list is filled with the integers 0 to 19.
+                Call addc("for item in range(20):")
+                Call addc("    " & ThisListBox & ".insert(t.END, item)")
+                Call addc(ThisListBox & ".place(x=" & Val(TKXTXT.Text) & ",y=" & Val(TKYTXT.Text) & ",width=" & CInt(Val(TKWTXT.Text)) & ",height=" & CInt(Val(TKHTXT.Text)) & ")")
+                Call addc("")
+                Call addc("#OutputString = " & ThisListBox & ".get(t.ACTIVE)")
+
+                TKItemsLst.Items.Add(ThisListBox)
+                TKAddNewList = False
 
                 '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
             ElseIf TKCheckO.Checked = True Then

@@ -153,6 +153,19 @@ Partial Public Class Main
             addc("#OutputString = " & ThisC & ".get()")
             TKItemsLst.Items.Add(ThisC)
             TKAddNewCombo = False
+        ElseIf TKListO.Checked = True Then
+            TKListCounter = TKListCounter + 1
+            Dim ThisC As String = "ThisListBox" & TKListCounter
+            addc("")
+            addc("# Adding ListBox . . ")
+            addc(ThisC & "=t.Listbox(" & Trim(TKItemsLst.Text) & ")")
+            addc("for item in range(20):")
+            addc("    " & ThisC & ".insert(t.END, item)")
+            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc("")
+            addc("#OutputString = " & ThisC & ".get(t.ACTIVE)")
+            TKItemsLst.Items.Add(ThisC)
+            TKAddNewList = False
         ElseIf TKCheckO.Checked = True Then
             TKCheckCounter = TKCheckCounter + 1
             Dim ThisVar As String = "CheckVariable" & TKCheckCounter
@@ -168,7 +181,7 @@ Partial Public Class Main
             addc("")
             addc("# Adding CheckBox . . ")
             addc(ThisC & "=t.Checkbutton(" & Trim(TKItemsLst.Text) & ", text='" & TKNameTXT.Text & "',variable = " & ThisVar & ",command=" & ThisFunction & ")")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ",width=" & CInt(Val(TKWTXT.Text)) & ",height=" & CInt(Val(TKHTXT.Text)) & ")")
+            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
             TKAddNewCheck = False
@@ -188,7 +201,7 @@ Partial Public Class Main
             addc("# Adding OptionBox . . ")
             ' Each option gets its counter as its value, so no two options share a value.
             addc(ThisC & "=t.Radiobutton(" & Trim(TKItemsLst.Text) & ", text='" & TKNameTXT.Text & "',variable = " & ThisVar & ",value=" & TKOptionCounter & ",command=" & ThisFunction & ")")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ",width=" & CInt(Val(TKWTXT.Text)) & ",height=" & CInt(Val(TKHTXT.Text)) & ")")
+            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
             TKAddNewOption = False

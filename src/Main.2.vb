@@ -883,7 +883,7 @@ Partial Public Class Main
         Call addc("")
         Call addc("#----------------------------------------------------")
         Call addc("# Drawing Hist graph ")
-        Call addc("plt.hist(SelectedData, bins=60, normed=False, alpha=1, Color ='r', histtype='stepfilled' )#it can be bar ,step")
+        Call addc("plt.hist(SelectedData, bins=60, normed=False, alpha=1, color ='r', histtype='stepfilled' )#it can be bar ,step")
         Call addc("")
         Call addc("plt.show()")
 

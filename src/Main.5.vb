@@ -216,7 +216,7 @@ Partial Public Class Main
         addc("#a = tf.constant(5,tf.float32)")
 
         addc("")
-        addc("with tf.Session() as sess : ")
+        addc("#with tf.Session() as sess : ")
         addc("#       print(sess.run(a))")
         addc("")
 

@@ -267,6 +267,10 @@ Partial Public Class Main
             Write_Var(gdon7.Text, gdol7.Text, gdov7.Text)
         End If
 
+        If Trim(gdov8.Text) <> "--" Then
+            Write_Var(gdon8.Text, gdol8.Text, gdov8.Text)
+        End If
+
         addc("")
 
         addc("#########################")
@@ -470,8 +474,8 @@ Partial Public Class Main
         addc("#########################")
         addc("# STEP 7 : Predicting . .   ")
         addc("")
-        addc("pred_fn = tf.estimator.inputs.pandas_input_fn(x = X_test, batch_size = Len(X_test), shuffle = False)")
-        addc("predictions = List(model.predict(input_fn = pred_fn))")
+        addc("pred_fn = tf.estimator.inputs.pandas_input_fn(x = X_test, batch_size = len(X_test), shuffle = False)")
+        addc("predictions = list(model.predict(input_fn = pred_fn))")
         addc("")
         addc("final_preds = []")
         addc("for pred in predictions : ")

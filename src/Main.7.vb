@@ -363,7 +363,7 @@ Partial Public Class Main
         ' Assigning Val to an Integer rounds the value, so 12.7 neurons becomes 13.
         x = Val(KRneuronstxt.Text)
         If OPTlinear.Checked = True Then
-            addc("        keras.layers.Dense(" & x & ", activation = tf.nn.linear),")
+            addc("        keras.layers.Dense(" & x & ", activation = keras.activations.linear),")
 
         ElseIf OPTrelu.Checked = True Then
             addc("        keras.layers.Dense(" & x & ", activation = tf.nn.relu),")

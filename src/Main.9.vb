@@ -346,7 +346,7 @@ Partial Public Class Main
         addc("        keras.layers.Embedding(input_dim = " & Val(EmbeddingInputTXT.Text) & ", output_dim = " & Val(EmbeddingOutputTXT.Text) & ",")
         addc("                               embeddings_initializer = 'uniform',embeddings_regularizer = None,")
         addc("                               activity_regularizer = None,embeddings_constraint = None,")
-        addc("                               mask_zero = False,input_length = None),")
+        addc("                               mask_zero = False,input_length = " & Trim(EmbeddingLengthTXT.Text) & "),")
 
         KRendcmd.Enabled = True
 

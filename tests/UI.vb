@@ -62,6 +62,10 @@ Module UI
         Main.Invoke(steps)
     End Sub
 
+    Function Run(Of T)(steps As Func(Of T)) As T
+        Return Main.Invoke(steps)
+    End Function
+
     ''' <summary>Opens the tabs that hold the control, as a user does to reach it.</summary>
     Sub OpenTabs(c As Control)
         Dim p = c.Parent
