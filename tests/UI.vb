@@ -40,11 +40,16 @@ Module UI
         t.IsBackground = True
         t.Start()
         shown.WaitOne()
+        ' The message loop ends before the test domain unloads; an aborted loop hangs the unload.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                             window.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                             t.Join(5000)
+                                                         End Sub
     End Sub
 
     Private Sub Answering(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If f Is window OrElse Not f.Visible OrElse answered.Contains(f) Then Continue For
+            If f Is window OrElse Not f.Visible OrElse Not f.Modal OrElse answered.Contains(f) Then Continue For
             If f.GetType.Name = "MessageBoxForm" Then
                 answered.Add(f)
                 Messages.Add(f.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
