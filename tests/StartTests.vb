@@ -25,4 +25,38 @@ Public Class StartTests
         Run(Sub() Click(UI.Main.Button83))
         Assert.Equal("About", seen)
     End Sub
+
+    Private Function Windows(name As String) As String()
+        Dim search = Process.Start(New ProcessStartInfo("xdotool", "search --name """ & name & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim ids = search.StandardOutput.ReadToEnd.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        search.WaitForExit()
+        Return ids
+    End Function
+
+    <Fact>
+    Sub Exit_ends_the_program()
+        Dim m = UI.Main ' the tests' own window is up
+        ' Exit ends the whole process, so the program runs on its own here, asking this machine
+        ' for versions as the tests do. Its Exit button is the window named Exit that the tests'
+        ' own window does not have; xdotool clicks it.
+        Dim own = Windows("^Exit$")
+        Dim config = Path.Combine(Application.StartupPath, "ML2.exe.config")
+        File.WriteAllText(config, File.ReadAllText(config).Replace("https://updates.example/mlhelper/0/", "http://127.0.0.1:8137/mlhelper/0/"))
+        Using program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Application.StartupPath, "ML2.exe") & """") With {.UseShellExecute = False})
+            Try
+                Dim button As String = Nothing
+                For i = 1 To 300
+                    button = Windows("^Exit$").Except(own).FirstOrDefault
+                    If button IsNot Nothing Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                Threading.Thread.Sleep(2000)
+                Process.Start("xdotool", "mousemove --window " & button & " 20 10 click 1").WaitForExit()
+                Assert.True(program.WaitForExit(30000))
+                Assert.Equal(0, program.ExitCode)
+            Finally
+                If Not program.HasExited Then program.Kill()
+            End Try
+        End Using
+    End Sub
 End Class
