@@ -35,27 +35,32 @@ Public Class StartTests
 
     <Fact>
     Sub Exit_ends_the_program()
-        Dim m = UI.Main ' the tests' own window is up
         ' Exit ends the whole process, so the program runs on its own here, asking this machine
         ' for versions as the tests do. Its Exit button is the window named Exit that the tests'
-        ' own window does not have; xdotool clicks it.
-        Dim own = Windows("^Exit$")
+        ' own window does not have; the tests' window steps aside while xdotool clicks it.
+        Dim own = Run(Function() Windows("^Exit$"))
+        Dim place = UI.Main.Location
         Dim config = Path.Combine(Application.StartupPath, "ML2.exe.config")
         File.WriteAllText(config, File.ReadAllText(config).Replace("https://updates.example/mlhelper/0/", "http://127.0.0.1:8137/mlhelper/0/"))
         Using program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Application.StartupPath, "ML2.exe") & """") With {.UseShellExecute = False})
             Try
+                Run(Sub() UI.Main.Location = New Point(-3000, -3000))
                 Dim button As String = Nothing
                 For i = 1 To 300
                     button = Windows("^Exit$").Except(own).FirstOrDefault
                     If button IsNot Nothing Then Exit For
                     Threading.Thread.Sleep(100)
                 Next
-                Threading.Thread.Sleep(2000)
-                Process.Start("xdotool", "mousemove --window " & button & " 20 10 click 1").WaitForExit()
-                Assert.True(program.WaitForExit(30000))
+                ' A click that comes before the window is up is lost, so it is tried again.
+                For i = 1 To 10
+                    Process.Start("xdotool", "mousemove --window " & button & " 20 10 click 1").WaitForExit()
+                    If program.WaitForExit(3000) Then Exit For
+                Next
+                Assert.True(program.HasExited)
                 Assert.Equal(0, program.ExitCode)
             Finally
                 If Not program.HasExited Then program.Kill()
+                Run(Sub() UI.Main.Location = place)
             End Try
         End Using
     End Sub
