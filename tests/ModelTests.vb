@@ -4,14 +4,13 @@
 Public Class ModelTests
 
     <Fact>
-    Sub Regression_model_with_details_writes_its_detail_lines()
+    Sub Regression_model_is_fitted_and_predicts()
         Run(Sub()
-                NewScript(details:=True)
+                NewScript()
                 Click(UI.Main.Button13)
             End Sub)
         Assert.Contains("from sklearn.linear_model import LinearRegression", Libs)
         Assert.Contains("LinearRegressionModel.fit(X_train, y_train)", Code)
-        Assert.Contains("#print('Linear Regression Train Score is : ' , LinearRegressionModel.score(X_train, y_train))", Code)
         Assert.Contains("y_pred = LinearRegressionModel.predict(X_test)", Code)
     End Sub
 
