@@ -5,10 +5,13 @@ Public Class DataFileDetails
         addl("import pandas as pd")
         addc("#reading data")
 
+        ' With no delimiter chosen pandas uses its default. A backslash is doubled inside the
+        ' Python string.
+        Dim sep As String = If(dtxt.Text = "", "", " , sep = '" & Replace(dtxt.Text, "\", "\\") & "'")
         If coln = 0 Then
-            addc("data = pd.read_csv('" + fnamelbl.Text + "' , sep = '" + dtxt.Text + "')")
+            addc("data = pd.read_csv('" + fnamelbl.Text + "'" + sep + ")")
         Else
-            addc("data = pd.read_csv('" + fnamelbl.Text + "' , sep = '" + dtxt.Text + "' , skiprows = " & coln & ")")
+            addc("data = pd.read_csv('" + fnamelbl.Text + "'" + sep + " , skiprows = " & coln & ")")
         End If
 
 

@@ -89,7 +89,7 @@ Partial Public Class Main
             Call addc("#print('KMeansModel Test Score is : ' , KMeansModel.score(X_test))")
             Call addc("#print('KMeansModel centers are : ' , KMeansModel.cluster_centers_)")
             Call addc("#print('KMeansModel labels are : ' , KMeansModel.labels_)")
-            Call addc("#print('KMeansModel intertia is : ' , KMeansModel.inertia_)")
+            Call addc("#print('KMeansModel inertia is : ' , KMeansModel.inertia_)")
             Call addc("#print('----------------------------------------------------')")
         End If
         Call addc("")

@@ -164,7 +164,7 @@ Partial Public Class Main
         addc("")
         addc("#----------------------------------------------------")
 
-        addc("a = tf.Variable(3, tf.float32)")
+        addc("a = tf.Variable(3, dtype=tf.float32)")
         addc("")
         addc("#====================================")
         addc("#   To change it , use the formula . .  ")
@@ -364,7 +364,7 @@ Partial Public Class Main
         ElseIf Trim(Type) = "Variable" Then
 
 
-            addc(Trim(Name) & " = tf.Variable(" & Val(Value) & " , tf.float32)")
+            addc(Trim(Name) & " = tf.Variable(" & Val(Value) & " , dtype=tf.float32)")
 
         ElseIf Trim(Type) = "Place Holder" Then
 

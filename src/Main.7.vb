@@ -513,9 +513,8 @@ Partial Public Class Main
             addc("this_file = open('" & addtxt() & "','a+')")
         End If
 
-        ' A multiline TextBox separates its lines with CRLF, so this gives one entry per typed
-        ' line.
-        Dim zz As String() = Split(nlpr_texttxt.Text, vbCrLf)
+        ' Lines gives one entry per typed line, whichever line break the box uses.
+        Dim zz As String() = nlpr_texttxt.Lines
 
         For xl = 0 To UBound(zz)
             ' Each line is written with a leading '\n', so the file content begins with a newline.

@@ -471,9 +471,9 @@ Partial Public Class Main
         addc("")
 
         addc("ThisWidth = " & Val(TKFormWTXT.Text))
-        ' The written height is 95% of the typed value, so 600 becomes 570. The preview form uses
-        ' the full value.
-        addc("ThisHeight = " & Val(TKFormHTXT.Text) * 0.95)
+        ' The written height is 95% of the typed value, rounded down to a whole number, so 600
+        ' becomes 570. The preview form uses the full value.
+        addc("ThisHeight = " & Int(Val(TKFormHTXT.Text) * 0.95))
         addc("")
 
         addc("master = t.Tk()")

@@ -41,6 +41,23 @@ Public Class LoadTests
         Assert.Contains("X = data.drop(['price'], axis=1, inplace=False)", Code)
         Assert.Contains("y = data['price']", Code)
 
+        ' With no delimiter chosen pandas keeps its default; a backslash is doubled in Python.
+        OnDialog = Sub(f) Click(CType(f, ML_2.DataFileDetails).backcmd)
+        Run(Sub() Click(m.pathcmd))
+        Assert.Contains("data = pd.read_csv('" & csv & "')", Code)
+        csv = Path.Combine(Path.GetTempPath, "ml2-backslash.csv")
+        File.WriteAllLines(csv, {"rooms\price", "3\100"})
+        OnDialog = Sub(f)
+                       Dim d = CType(f, ML_2.DataFileDetails)
+                       Click(d.d6lbl)
+                       Click(d.backcmd)
+                   End Sub
+        Run(Sub()
+                m.pathtxt.Text = csv
+                Click(m.pathcmd)
+            End Sub)
+        Assert.Contains("data = pd.read_csv('" & csv & "' , sep = '\\')", Code)
+
         ' Open with no path says so and opens nothing.
         Run(Sub()
                 NewScript()

@@ -11,7 +11,7 @@ Public Class NLPTests
                 m.nlpr_filetxt.Text = ""
                 Click(m.nlpr_writecmd)
                 m.nlpr_filetxt.Text = "notes"
-                m.nlpr_texttxt.Text = "first line" & vbCrLf & " second line "
+                m.nlpr_texttxt.Text = "first line" & vbLf & " second line "
                 m.nlpr_write.Checked = True
                 Click(m.nlpr_writecmd)
                 Click(m.nlp_readcmd)

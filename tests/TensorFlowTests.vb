@@ -22,7 +22,7 @@ Public Class TensorFlowTests
         Assert.Contains("import tensorflow as tf", Libs)
         Assert.Contains("(X_train, y_train), (X_test, y_test) = tf.keras.datasets.fashion_mnist.load_data()", Code)
         Assert.Contains("a = tf.constant(3,tf.float32)", Code)
-        Assert.Contains("a = tf.Variable(3, tf.float32)", Code)
+        Assert.Contains("a = tf.Variable(3, dtype=tf.float32)", Code)
         Assert.Contains("a = tf.placeholder(tf.float32)", Code)
         Assert.Contains("result = tf.add(a, b)" & vbCrLf & vbCrLf & "with tf.Session() as sess : " & vbCrLf & "       print(sess.run(result))", Code)
     End Sub
@@ -53,7 +53,7 @@ Public Class TensorFlowTests
         Assert.Contains("x = tf.Variable(0.0)", Code)
         Assert.Contains(m.gdon1.Text & " = tf.constant(1 , tf.float32)", Code)
         Assert.Contains(m.gdon7.Text & " = tf.constant(7 , tf.float32)", Code)
-        Assert.Contains(m.gdon8.Text & " = tf.Variable(8 , tf.float32)" & vbCrLf & vbCrLf & "#########################" & vbCrLf & "# STEP 3", Code)
+        Assert.Contains(m.gdon8.Text & " = tf.Variable(8 , dtype=tf.float32)" & vbCrLf & vbCrLf & "#########################" & vbCrLf & "# STEP 3", Code)
         Assert.Contains("GDOObject= tf.train.GradientDescentOptimizer(0.05).minimize(diff)", Code)
     End Sub
 

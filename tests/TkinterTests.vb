@@ -19,7 +19,7 @@ Public Class TkinterTests
                 m.TKFormWTXT.Text = "800"
                 m.TKFormHTXT.Text = ""
                 Click(m.TKFormAdd)
-                m.TKFormHTXT.Text = "600"
+                m.TKFormHTXT.Text = "450"
                 m.TKFormTitleTxt.Text = " "
                 Click(m.TKFormAdd)
                 m.TKFormTitleTxt.Text = "My Program"
@@ -30,6 +30,7 @@ Public Class TkinterTests
         Assert.Equal(800, Preview.Width)
         Assert.Equal({"Please enter Width . .", "Please enter Height . .", "Please enter Title . ."}, Messages)
         Assert.Contains("import tkinter as t", Libs)
+        Assert.Contains("ThisHeight = 427" & vbCrLf, Code)
         Assert.Contains("master = t.Tk()", Code)
         Assert.Equal("master", m.TKItemsLst.Text)
 
