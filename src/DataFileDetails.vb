@@ -146,9 +146,10 @@ Public Class DataFileDetails
 
     Private Sub dtxt_TextChanged(sender As Object, e As EventArgs) Handles dtxt.TextChanged
         ' Clearing dtxt in backcmd_Click fires this event, and this guard stops it from rebuilding
-        ' the lists. Clicking the same delimiter button twice does not fire the event again.
+        ' the lists. Clicking the same delimiter button twice does not fire the event again. A new
+        ' delimiter gives new column names, so the earlier selection is reset with them.
         If dtxt.Text <> "" Then
-            showf()
+            resetcmd_Click(sender, e)
 
         End If
     End Sub

@@ -23,16 +23,16 @@ Partial Public Class Main
     ''' </summary>
     Dim TKTagCounter As Integer
     ''' <summary>
-    ''' ThisTag holds the tag of the control placed last, whatever its type. If a group is placed
-    ''' (tag 1) and then a button (tag 2), choosing the group again updates the button.
+    ''' One tag per control type, holding the tag of that type's control placed last. If a group is
+    ''' placed (tag 1) and then a button (tag 2), choosing the group again updates the group.
     ''' </summary>
-    Dim ThisTag As Integer
+    Dim TKGroupTag, TKButtonTag, TKLabelTag, TKTexTag, TKScrollTag, TKComboTag, TKListTag, TKCheckTag, TKOptionTag, TKImageTag As Integer
 
 #Region "ToolKit"
     ''' <summary>
     ''' Validates the inputs, then either places a new control of the chosen type on TForm or, once
-    ''' that type has been placed, moves, resizes and retitles the control tagged ThisTag. Only one
-    ''' message is shown per press, and focus goes to the first field that fails.
+    ''' that type has been placed, moves, resizes and retitles the control with that type's tag.
+    ''' Only one message is shown per press, and focus goes to the first field that fails.
     ''' </summary>
     Private Sub TKShowCmd_Click(sender As Object, e As EventArgs) Handles TKShowCmd.Click
         ' Val reads only the leading number and skips blanks, so "12px" gives 12, " 1 2" gives 12,
@@ -70,11 +70,11 @@ Partial Public Class Main
                     ThisFrame.Width = Val(TKWTXT.Text)
                     ThisFrame.Height = Val(TKHTXT.Text)
                     ThisFrame.Text = Trim(TKNameTXT.Text)
-                    ' The counter goes up before ThisTag is copied, so ThisTag always equals the
+                    ' The counter goes up before the tag is copied, so TKGroupTag always equals the
                     ' newest tag.
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
-                    ThisFrame.Tag = ThisTag
+                    TKGroupTag = TKTagCounter
+                    ThisFrame.Tag = TKGroupTag
                     ThisFrame.Visible = True
                     TForm.Controls.Add(ThisFrame)
                     TKAddNewGroup = True
@@ -84,7 +84,7 @@ Partial Public Class Main
                     For Each ctl In TForm.Controls
                         ' Tag is stored as an Integer and compared through Val, so the match is
                         ' numeric. At most one control carries a given tag.
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKGroupTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)
@@ -104,9 +104,9 @@ Partial Public Class Main
                     ThisBut.BringToFront()
                     ThisBut.Text = Trim(TKNameTXT.Text)
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
+                    TKButtonTag = TKTagCounter
                     ThisBut.BringToFront()
-                    ThisBut.Tag = ThisTag
+                    ThisBut.Tag = TKButtonTag
                     ThisBut.BringToFront()
                     ThisBut.Visible = True
                     ThisBut.BringToFront()
@@ -117,7 +117,7 @@ Partial Public Class Main
                     ThisBut.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKButtonTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)
@@ -137,9 +137,9 @@ Partial Public Class Main
                     ThisLab.BringToFront()
                     ThisLab.Text = Trim(TKNameTXT.Text)
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
+                    TKLabelTag = TKTagCounter
                     ThisLab.BringToFront()
-                    ThisLab.Tag = ThisTag
+                    ThisLab.Tag = TKLabelTag
                     ThisLab.BringToFront()
                     ThisLab.Visible = True
                     ThisLab.BringToFront()
@@ -148,7 +148,7 @@ Partial Public Class Main
                     ThisLab.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKLabelTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)
@@ -170,9 +170,9 @@ Partial Public Class Main
                     ThisTex.BringToFront()
                     ThisTex.Text = Trim(TKNameTXT.Text)
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
+                    TKTexTag = TKTagCounter
                     ThisTex.BringToFront()
-                    ThisTex.Tag = ThisTag
+                    ThisTex.Tag = TKTexTag
                     ThisTex.BringToFront()
                     ThisTex.Visible = True
                     ThisTex.BringToFront()
@@ -181,7 +181,7 @@ Partial Public Class Main
                     ThisTex.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKTexTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)
@@ -201,9 +201,9 @@ Partial Public Class Main
                     ThisSorll.Height = Val(TKHTXT.Text)
                     ThisSorll.BringToFront()
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
+                    TKScrollTag = TKTagCounter
                     ThisSorll.BringToFront()
-                    ThisSorll.Tag = ThisTag
+                    ThisSorll.Tag = TKScrollTag
                     ThisSorll.BringToFront()
                     ThisSorll.Visible = True
                     ThisSorll.BringToFront()
@@ -212,7 +212,7 @@ Partial Public Class Main
                     ThisSorll.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKScrollTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)
@@ -232,9 +232,9 @@ Partial Public Class Main
                     ThisCom.Height = Val(TKHTXT.Text)
                     ThisCom.BringToFront()
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
+                    TKComboTag = TKTagCounter
                     ThisCom.BringToFront()
-                    ThisCom.Tag = ThisTag
+                    ThisCom.Tag = TKComboTag
                     ThisCom.BringToFront()
                     ThisCom.Visible = True
                     ThisCom.BringToFront()
@@ -243,7 +243,7 @@ Partial Public Class Main
                     ThisCom.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKComboTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)
@@ -258,15 +258,15 @@ Partial Public Class Main
                     ThisLst.Width = Val(TKWTXT.Text)
                     ThisLst.Height = Val(TKHTXT.Text)
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
-                    ThisLst.Tag = ThisTag
+                    TKListTag = TKTagCounter
+                    ThisLst.Tag = TKListTag
                     ThisLst.Visible = True
                     TForm.Controls.Add(ThisLst)
                     TKAddNewList = True
                     ThisLst.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKListTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)
@@ -285,9 +285,9 @@ Partial Public Class Main
                     ThisCh.BringToFront()
                     ThisCh.Text = Trim(TKNameTXT.Text)
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
+                    TKCheckTag = TKTagCounter
                     ThisCh.BringToFront()
-                    ThisCh.Tag = ThisTag
+                    ThisCh.Tag = TKCheckTag
                     ThisCh.BringToFront()
                     ThisCh.Visible = True
                     ThisCh.BringToFront()
@@ -296,7 +296,7 @@ Partial Public Class Main
                     ThisCh.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKCheckTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)
@@ -316,9 +316,9 @@ Partial Public Class Main
                     ThisOp.BringToFront()
                     ThisOp.Text = Trim(TKNameTXT.Text)
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
+                    TKOptionTag = TKTagCounter
                     ThisOp.BringToFront()
-                    ThisOp.Tag = ThisTag
+                    ThisOp.Tag = TKOptionTag
                     ThisOp.BringToFront()
                     ThisOp.Visible = True
                     ThisOp.BringToFront()
@@ -327,7 +327,7 @@ Partial Public Class Main
                     ThisOp.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKOptionTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)
@@ -346,9 +346,9 @@ Partial Public Class Main
                     Thisim.Height = Val(TKHTXT.Text)
                     Thisim.BringToFront()
                     TKTagCounter += 1
-                    ThisTag = TKTagCounter
+                    TKImageTag = TKTagCounter
                     Thisim.BringToFront()
-                    Thisim.Tag = ThisTag
+                    Thisim.Tag = TKImageTag
                     Thisim.BringToFront()
                     Thisim.Visible = True
                     Thisim.BringToFront()
@@ -360,7 +360,7 @@ Partial Public Class Main
                     Thisim.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
-                        If Val(ctl.Tag) = ThisTag Then
+                        If Val(ctl.Tag) = TKImageTag Then
                             ctl.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
                             ctl.Width = Val(TKWTXT.Text)
                             ctl.Height = Val(TKHTXT.Text)

@@ -23,14 +23,14 @@ Partial Public Class Main
 
         Dim QQ As Object
 
-        ' The branches differ only in which TKAddNew flag is cleared; the checked type picks the
-        ' flag, not the control that gets hidden.
+        ' The branches differ only in which tag is matched and which TKAddNew flag is cleared; the
+        ' checked type picks both.
         If TKFrameO.Checked = True Then
 
             For Each QQ In TForm.Controls
                 ' Val turns each Tag into a number, so a non-numeric Tag counts as 0; every
-                ' control whose number equals ThisTag is hidden, not only the first match.
-                If Val(QQ.Tag) = ThisTag Then
+                ' control whose number equals TKGroupTag is hidden, not only the first match.
+                If Val(QQ.Tag) = TKGroupTag Then
                     ' QQ is Object, so this late-bound call needs Option Strict Off; the control
                     ' stays on TForm and keeps its entry in TKItemsLst, so later code can still
                     ' name it as a parent.
@@ -42,7 +42,7 @@ Partial Public Class Main
         ElseIf TKButO.Checked = True Then
 
             For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = ThisTag Then
+                If Val(QQ.Tag) = TKButtonTag Then
                     QQ.visible = False
                     TKAddNewButton = False
                 End If
@@ -51,7 +51,7 @@ Partial Public Class Main
         ElseIf TKLabO.Checked = True Then
 
             For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = ThisTag Then
+                If Val(QQ.Tag) = TKLabelTag Then
                     QQ.visible = False
                     TKAddNewLabel = False
                 End If
@@ -60,7 +60,7 @@ Partial Public Class Main
         ElseIf TKTexO.Checked = True Then
 
             For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = ThisTag Then
+                If Val(QQ.Tag) = TKTexTag Then
                     QQ.visible = False
                     TKAddNewTex = False
                 End If
@@ -69,7 +69,7 @@ Partial Public Class Main
         ElseIf TKScrollO.Checked = True Then
 
             For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = ThisTag Then
+                If Val(QQ.Tag) = TKScrollTag Then
                     QQ.visible = False
                     TKAddNewScroll = False
                 End If
@@ -78,7 +78,7 @@ Partial Public Class Main
         ElseIf TKComboO.Checked = True Then
 
             For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = ThisTag Then
+                If Val(QQ.Tag) = TKComboTag Then
                     QQ.visible = False
                     TKAddNewCombo = False
                 End If
@@ -87,7 +87,7 @@ Partial Public Class Main
         ElseIf TKListO.Checked = True Then
 
             For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = ThisTag Then
+                If Val(QQ.Tag) = TKListTag Then
                     QQ.visible = False
                     TKAddNewList = False
                 End If
@@ -96,7 +96,7 @@ Partial Public Class Main
         ElseIf TKCheckO.Checked = True Then
 
             For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = ThisTag Then
+                If Val(QQ.Tag) = TKCheckTag Then
                     QQ.visible = False
                     TKAddNewCheck = False
                 End If
@@ -105,7 +105,7 @@ Partial Public Class Main
         ElseIf TKOptionO.Checked = True Then
 
             For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = ThisTag Then
+                If Val(QQ.Tag) = TKOptionTag Then
                     QQ.visible = False
                     TKAddNewOption = False
                 End If
@@ -114,7 +114,7 @@ Partial Public Class Main
         ElseIf TKImageO.Checked = True Then
 
             For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = ThisTag Then
+                If Val(QQ.Tag) = TKImageTag Then
                     QQ.visible = False
                     TKAddNewImage = False
                 End If
@@ -156,7 +156,7 @@ Partial Public Class Main
                 Call addc("# Adding Frame . . ")
                 ' Unlike the other branches, width and height skip CInt here, so a value such as
                 ' 12.5 reaches the Python line unchanged.
-                Call addc(ThisFrame & "=t.LabelFrame(" & Trim(TKItemsLst.Text) & ",text='" & Trim(TKNameTXT.Text) & "',width=" & Val(TKWTXT.Text) & ",height =" & Val(TKHTXT.Text) & ")")
+                Call addc(ThisFrame & "=t.LabelFrame(" & Trim(TKItemsLst.Text) & ",text='" & pytext(Trim(TKNameTXT.Text)) & "',width=" & Val(TKWTXT.Text) & ",height =" & Val(TKHTXT.Text) & ")")
                 ' X and Y are not validated; non-numeric text places the widget at 0.
                 Call addc(ThisFrame & ".place(x=" & Val(TKXTXT.Text) & ",y=" & Val(TKYTXT.Text) & ")")
                 Call addc("")
@@ -183,7 +183,7 @@ Partial Public Class Main
                 ' Tk sizes a text button in characters and lines, so pixels are divided by 9 and
                 ' 20; CInt rounds halves to even, e.g. 180 x 40 gives width=20, height=2, and 90
                 ' high gives 4.
-                Call addc(ThisButton & "=t.Button(" & Trim(TKItemsLst.Text) & ",text='" & Trim(TKNameTXT.Text) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ",command=" & ButtonFunction & ",relief=ThisRel,bitmap=ThisImage)")
+                Call addc(ThisButton & "=t.Button(" & Trim(TKItemsLst.Text) & ",text='" & pytext(Trim(TKNameTXT.Text)) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ",command=" & ButtonFunction & ",relief=ThisRel,bitmap=ThisImage)")
                 Call addc(ThisButton & ".place(x=" & Val(TKXTXT.Text) & ",y =" & Val(TKYTXT.Text) & ")")
                 Call addc("")
 
@@ -200,7 +200,7 @@ Partial Public Class Main
                 Call addc("# Adding Label . . ")
                 ' Same character and line units as the button: a 135 x 60 entry yields width=15,
                 ' height=3.
-                Call addc(ThisLabel & "=t.Label(" & Trim(TKItemsLst.Text) & ",text='" & Trim(TKNameTXT.Text) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ")")
+                Call addc(ThisLabel & "=t.Label(" & Trim(TKItemsLst.Text) & ",text='" & pytext(Trim(TKNameTXT.Text)) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ")")
                 Call addc(ThisLabel & ".place(x=" & Val(TKXTXT.Text) & ",y=" & Val(TKYTXT.Text) & ")")
                 Call addc("")
 
@@ -224,7 +224,7 @@ Partial Public Class Main
                 Call addc("")
 
                 Call addc("# Adding Text . . ")
-                Call addc(ThisText & "=t.Entry(" & Trim(TKItemsLst.Text) & ",text= '" & Trim(TKNameTXT.Text) & "',textvariable=" & TextVariable & ")")
+                Call addc(ThisText & "=t.Entry(" & Trim(TKItemsLst.Text) & ",text= '" & pytext(Trim(TKNameTXT.Text)) & "',textvariable=" & TextVariable & ")")
                 ' Here place() sets width and height in pixels, so the raw values go through
                 ' without scaling.
                 Call addc(ThisText & ".place(x=" & Val(TKXTXT.Text) & ",y=" & Val(TKYTXT.Text) & ",width=" & CInt(Val(TKWTXT.Text)) & ",height=" & CInt(Val(TKHTXT.Text)) & ")")
@@ -322,7 +322,7 @@ Partial Public Class Main
                 Call addc("# Adding CheckBox . . ")
                 ' The title is used here without Trim, unlike the frame, button, label and entry
                 ' branches.
-                Call addc(ThisCheck & "=t.Checkbutton(" & Trim(TKItemsLst.Text) & ", text='" & TKNameTXT.Text & "',variable = " & ThisChkVariable & ",command=" & ThisCheckFunction & ")")
+                Call addc(ThisCheck & "=t.Checkbutton(" & Trim(TKItemsLst.Text) & ", text='" & pytext(TKNameTXT.Text) & "',variable = " & ThisChkVariable & ",command=" & ThisCheckFunction & ")")
                 Call addc(ThisCheck & ".place(x=" & Val(TKXTXT.Text) & ",y=" & Val(TKYTXT.Text) & ",width=" & CInt(Val(TKWTXT.Text)) & ",height=" & CInt(Val(TKHTXT.Text)) & ")")
                 Call addc("")
 
@@ -349,7 +349,7 @@ Partial Public Class Main
                 Call addc("# Adding OptionBox . . ")
                 ' Each radio button gets its own IntVar, and its value is its counter, so
                 ' selecting the third option stores 3.
-                Call addc(ThisOption & "=t.Radiobutton(" & Trim(TKItemsLst.Text) & ", text='" & TKNameTXT.Text & "',variable = " & ThisOptVariable & ",value=" & TKOptionCounter & ",command=" & ThisOptionFunction & ")")
+                Call addc(ThisOption & "=t.Radiobutton(" & Trim(TKItemsLst.Text) & ", text='" & pytext(TKNameTXT.Text) & "',variable = " & ThisOptVariable & ",value=" & TKOptionCounter & ",command=" & ThisOptionFunction & ")")
                 Call addc(ThisOption & ".place(x=" & Val(TKXTXT.Text) & ",y=" & Val(TKYTXT.Text) & ",width=" & CInt(Val(TKWTXT.Text)) & ",height=" & CInt(Val(TKHTXT.Text)) & ")")
                 Call addc("")
 

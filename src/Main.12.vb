@@ -55,7 +55,7 @@ Partial Public Class Main
             Dim ThisC As String = "ThisFrame" & TKFrameCounter
             addc("")
             addc("# Adding Frame . . ")
-            addc(ThisC & "=t.LabelFrame(" & Trim(TKItemsLst.Text) & ",text='" & Trim(TKNameTXT.Text) & "',width=" & Val(TKWTXT.Text) & ",height =" & Val(TKHTXT.Text) & ")")
+            addc(ThisC & "=t.LabelFrame(" & Trim(TKItemsLst.Text) & ",text='" & pytext(Trim(TKNameTXT.Text)) & "',width=" & Val(TKWTXT.Text) & ",height =" & Val(TKHTXT.Text) & ")")
             ' TKGridX and TKGridY count from 1, but Tkinter rows and columns count from 0, so each
             ' is reduced by one.
             addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
@@ -81,7 +81,7 @@ Partial Public Class Main
             ' Tk sizes buttons and labels in text units, so the pixel-like inputs are scaled. For
             ' example, width 180 becomes 20 and height 40 becomes 2. CInt rounds halves to even,
             ' so 4.5 becomes 4.
-            addc(ThisC & "=t.Button(" & Trim(TKItemsLst.Text) & ",text='" & Trim(TKNameTXT.Text) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ",command=" & ThisFunction & ",relief=ThisRel,bitmap=ThisImage)")
+            addc(ThisC & "=t.Button(" & Trim(TKItemsLst.Text) & ",text='" & pytext(Trim(TKNameTXT.Text)) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ",command=" & ThisFunction & ",relief=ThisRel,bitmap=ThisImage)")
             addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
@@ -91,7 +91,7 @@ Partial Public Class Main
             Dim ThisC As String = "ThisLabel" & TKLabelCounter
             addc("")
             addc("# Adding Label . . ")
-            addc(ThisC & "=t.Label(" & Trim(TKItemsLst.Text) & ",text='" & Trim(TKNameTXT.Text) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ")")
+            addc(ThisC & "=t.Label(" & Trim(TKItemsLst.Text) & ",text='" & pytext(Trim(TKNameTXT.Text)) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ")")
             addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
@@ -111,7 +111,7 @@ Partial Public Class Main
             addc("#OutputString = " & ThisVar & ".get()")
             addc("")
             addc("# Adding Text . . ")
-            addc(ThisC & "=t.Entry(" & Trim(TKItemsLst.Text) & ",text= '" & Trim(TKNameTXT.Text) & "',textvariable=" & ThisVar & ")")
+            addc(ThisC & "=t.Entry(" & Trim(TKItemsLst.Text) & ",text= '" & pytext(Trim(TKNameTXT.Text)) & "',textvariable=" & ThisVar & ")")
             addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
@@ -180,7 +180,7 @@ Partial Public Class Main
             addc(ThisVar & " = t.IntVar()")
             addc("")
             addc("# Adding CheckBox . . ")
-            addc(ThisC & "=t.Checkbutton(" & Trim(TKItemsLst.Text) & ", text='" & TKNameTXT.Text & "',variable = " & ThisVar & ",command=" & ThisFunction & ")")
+            addc(ThisC & "=t.Checkbutton(" & Trim(TKItemsLst.Text) & ", text='" & pytext(TKNameTXT.Text) & "',variable = " & ThisVar & ",command=" & ThisFunction & ")")
             addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
@@ -200,7 +200,7 @@ Partial Public Class Main
             addc("")
             addc("# Adding OptionBox . . ")
             ' Each option gets its counter as its value, so no two options share a value.
-            addc(ThisC & "=t.Radiobutton(" & Trim(TKItemsLst.Text) & ", text='" & TKNameTXT.Text & "',variable = " & ThisVar & ",value=" & TKOptionCounter & ",command=" & ThisFunction & ")")
+            addc(ThisC & "=t.Radiobutton(" & Trim(TKItemsLst.Text) & ", text='" & pytext(TKNameTXT.Text) & "',variable = " & ThisVar & ",value=" & TKOptionCounter & ",command=" & ThisFunction & ")")
             addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)

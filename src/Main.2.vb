@@ -483,7 +483,7 @@ Partial Public Class Main
         Call addc("CrossValidateValues1 = cross_validate(SelectedModel,X,y,cv=3,return_train_score = True)")
         ' When scoring is a tuple, result keys get the metric name as a suffix, e.g. test_r2 and
         ' test_neg_mean_squared_error. The print lines below depend on those names.
-        Call addc("CrossValidateValues2 = cross_validate(SelectedModel,X,y,cv=3,scoring=('r2','neg_mean_squared_error'))")
+        Call addc("CrossValidateValues2 = cross_validate(SelectedModel,X,y,cv=3,scoring=('r2','neg_mean_squared_error'),return_train_score = True)")
         If okdetails Then
             Call addc("")
             Call addc("# Showing Results")
@@ -672,8 +672,8 @@ Partial Public Class Main
         Call addc("#Calculating Prediction")
         Call addc("y_pred = PipelineModel.predict(X_test)")
         ' predict_proba only works when the last pipeline step supports it. The example ends in
-        ' LinearRegression, which does not.
-        Call addc("y_pred_proba = PipelineModel.predict_proba(X_test)")
+        ' LinearRegression, which does not, so the line is left commented for a classifier.
+        Call addc("#y_pred_proba = PipelineModel.predict_proba(X_test)")
         If okdetails Then
             Call addc("#print('Predicted Value for Pipeline Model is : ' , y_pred[:10])")
             Call addc("#print('Predicted Probabilities Values for Pipeline Model is : ' , y_pred_proba[:10])")
@@ -883,7 +883,7 @@ Partial Public Class Main
         Call addc("")
         Call addc("#----------------------------------------------------")
         Call addc("# Drawing Hist graph ")
-        Call addc("plt.hist(SelectedData, bins=60, normed=False, alpha=1, color ='r', histtype='stepfilled' )#it can be bar ,step")
+        Call addc("plt.hist(SelectedData, bins=60, density=False, alpha=1, color ='r', histtype='stepfilled' )#it can be bar ,step")
         Call addc("")
         Call addc("plt.show()")
 

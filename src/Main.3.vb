@@ -226,8 +226,10 @@ Partial Public Class Main
       projectstxt.Text = projectstxt.Text & vbCrLf & XX
 
     Loop
+    THE12.Close()
     Clipboard.Clear()
-    Clipboard.SetText(projectstxt.Text)
+    ' Clipboard.SetText rejects an empty string, so an empty project is not copied.
+    If projectstxt.Text <> "" Then Clipboard.SetText(projectstxt.Text)
     linestxt.Text = projectstxt.Lines.Count & "  Lines"
     pleasewaitcmd.Visible = False
 
@@ -373,12 +375,14 @@ Partial Public Class Main
           If Mid(LCase(xx), i, lenn) = LCase(Trim(projectssearch.Text)) Then
             ProjLst.Items.Add(FolderName(AllFiles(f)))
             ' Jumping out lists each project at most once and stops reading the rest of its file.
+            THE12.Close()
             GoTo ME22
           End If
         Next
 
 
       Loop
+      THE12.Close()
 ME22:
 
     Next
@@ -459,6 +463,7 @@ ME22:
     DELCODE()
     Itemlst.Items.Clear()
 
+    If pic.Image IsNot Nothing Then pic.Image.Dispose()
     pic.Image = Image.FromFile(Path.GetFullPath(DictFile & "\0.jpg"))
 
     Dim xitems As Object = DictFile & "\" & Sectorlst.Text
@@ -489,6 +494,7 @@ ME22:
       ff = tt.ReadLine
       ctxt.Text = ctxt.Text & vbCrLf & ff
     Loop
+    tt.Close()
 
     ' Clipboard.SetText rejects an empty string, so an empty sample stops here. The picture and
     ' PICCASE are then left unchanged.
@@ -498,6 +504,7 @@ ME22:
 
     ' The default picture is shown first, so a sample with no picture of its own does not keep the
     ' previous one.
+    If pic.Image IsNot Nothing Then pic.Image.Dispose()
     pic.Image = Image.FromFile(Path.GetFullPath(DictFile & "\0.jpg"))
 
     ' A .jpg is preferred, and .png is tried only when no .jpg exists.
@@ -506,6 +513,7 @@ ME22:
       xpic = DictFile & "\" & Sectorlst.Text & "\" & Itemlst.Text & "\0.png"
     End If
     If My.Computer.FileSystem.FileExists(xpic) = False Then Exit Sub
+    If pic.Image IsNot Nothing Then pic.Image.Dispose()
     pic.Image = Image.FromFile(Path.GetFullPath(xpic))
 
     ' PICCASE is set only after a picture is found, so clicking the picture reveals a file that

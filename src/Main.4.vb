@@ -32,6 +32,7 @@ Partial Public Class Main
             LineTxt = FilesTxt.readline
             ctxt.Text = ctxt.Text & vbNewLine & LineTxt
         Loop
+        FilesTxt.Close()
 
 
         ' Clipboard.SetText throws on an empty string, so blank code stops here; it also skips
@@ -50,6 +51,7 @@ Partial Public Class Main
 
         If My.Computer.FileSystem.FileExists(FFF) = True Then Else Exit Sub
 
+        If pic.Image IsNot Nothing Then pic.Image.Dispose()
         pic.Image = Image.FromFile(Path.GetFullPath(FFF))
 
         ' PICCASE becomes 2 only after a picture loaded here, and DELCODE sets it back to 0.
@@ -131,6 +133,7 @@ Partial Public Class Main
 
 
                                 Loop
+                                FilesTxt.Close()
                             End If
                         End If
                     Next
@@ -156,6 +159,7 @@ Partial Public Class Main
     Sub DELCODE()
         PICCASE = 0
         ctxt.Text = ""
+        If pic.Image IsNot Nothing Then pic.Image.Dispose()
         pic.Image = Image.FromFile(Path.GetFullPath(DictFile & "\0.jpg"))
     End Sub
 
@@ -202,10 +206,12 @@ Partial Public Class Main
                     projectstxt.Text = projectstxt.Text & vbNewLine & LINE
 
                 Loop
+                FilesTxt.Close()
 
 
                 Clipboard.Clear()
-                Clipboard.SetText(projectstxt.Text)
+                ' Clipboard.SetText rejects an empty string, so an empty project is not copied.
+                If projectstxt.Text <> "" Then Clipboard.SetText(projectstxt.Text)
 
                 pleasewaitcmd.Visible = False
                 Exit For
@@ -220,6 +226,9 @@ Partial Public Class Main
     End Sub
 
     Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Numbers are written into Python code, which takes a decimal point whatever the user's
+        ' culture.
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = Globalization.CultureInfo.InvariantCulture
         appPath = Application.StartupPath
         DictFile = appPath & "\Data\Code Dictionary"
         ProjFiles = appPath & "\Data\Projects"
@@ -268,6 +277,7 @@ pls:
         Dim objReader As StreamReader
         objReader = My.Computer.FileSystem.OpenTextFileReader(DataFile)
         vers = objReader.ReadLine()
+        objReader.Close()
 
         Label18.Text = "Software : " & vers
 
@@ -275,6 +285,7 @@ pls:
         DataFile = MNN & "Frames.dll"
         objReader = My.Computer.FileSystem.OpenTextFileReader(DataFile)
         bb = objReader.ReadLine()
+        objReader.Close()
 
         Label1.Text = "Data : " & bb
 
@@ -302,6 +313,7 @@ pls:
         objReader = My.Computer.FileSystem.OpenTextFileReader(DataFile)
         Dim SOFTWAREVERSIONASOINURL As Object
         SOFTWAREVERSIONASOINURL = objReader.ReadLine()
+        objReader.Close()
         ' This is a plain string comparison. Any difference, not only a higher version, counts as
         ' newer.
         If SOFTWAREVERSIONASOINURL <> vers Then
@@ -323,6 +335,7 @@ pls:
         objReader = My.Computer.FileSystem.OpenTextFileReader(DataFile)
         Dim DATAVERSIONASOINURL As Object
         DATAVERSIONASOINURL = objReader.ReadLine()
+        objReader.Close()
 
         If DATAVERSIONASOINURL <> bb Then
 

@@ -457,7 +457,7 @@ Partial Public Class Main
         addc("#########################")
         addc("# STEP 4 : Predicting . .   ")
         addc("")
-        addc("y_pred = KerasModel.predict(X_train)")
+        addc("y_pred = KerasModel.predict(X_test)")
         addc("")
 
         addc("print('Prediction Shape is {}'.format(y_pred.shape))")
@@ -468,7 +468,7 @@ Partial Public Class Main
         addc("#########################")
         addc("# STEP 5 : Evaluating . .   ")
         addc("")
-        addc("ModelLoss, ModelAccuracy = KerasModel.evaluate(X_train, y_train)")
+        addc("ModelLoss, ModelAccuracy = KerasModel.evaluate(X_test, y_test)")
         addc("")
         addc("print('Model Loss is {}'.format(ModelLoss))")
         addc("print('Model Accuracy is {}'.format(ModelAccuracy ))")
@@ -519,7 +519,7 @@ Partial Public Class Main
         For xl = 0 To UBound(zz)
             ' Each line is written with a leading '\n', so the file content begins with a newline.
             ' Spaces at both ends of each line are removed.
-            addc("this_file.write('\n" & Trim(zz(xl)) & "')")
+            addc("this_file.write('\n" & pytext(Trim(zz(xl))) & "')")
 
         Next
 
@@ -528,9 +528,10 @@ Partial Public Class Main
 
     End Sub
     ''' <summary>
-    ''' Builds the file name for the text read and write scripts. ".txt" is added unless the fourth
-    ''' character from the end is a dot, so only three-letter extensions are kept: "notes.csv" stays
-    ''' as it is, "data" becomes "data.txt", and "report.docx" becomes "report.docx.txt".
+    ''' Builds the file name for the text read and write scripts, escaped for a Python string. ".txt"
+    ''' is added unless the fourth character from the end is a dot, so only three-letter extensions
+    ''' are kept: "notes.csv" stays as it is, "data" becomes "data.txt", and "report.docx" becomes
+    ''' "report.docx.txt".
     ''' </summary>
     Function addtxt() As String
         Dim t As String
@@ -547,7 +548,7 @@ Partial Public Class Main
             End If
         End If
 
-        Return t
+        Return pytext(t)
     End Function
 
     Private Sub nlp_readcmd_Click(sender As Object, e As EventArgs) Handles nlp_readcmd.Click
@@ -577,7 +578,7 @@ Partial Public Class Main
         addc("#-----------------------------")
         addc("# Reading PDF File")
         addc("")
-        addc("pdf_file = open('" & Trim(nlpr_pdftexttxt.Text) & "','rb')")
+        addc("pdf_file = open('" & pytext(Trim(nlpr_pdftexttxt.Text)) & "','rb')")
         addc("")
         addc("pdf_text = [0]")
         addc("pdf_reader = PyPDF2.PdfFileReader(pdf_file)")

@@ -310,8 +310,8 @@ Partial Public Class Main
         addc("")
         addc("for match_id, start, end in found_matches:")
         addc("    string_id = nlp.vocab.strings[match_id]")
-        ' Three extra tokens on each side show the phrase with some context.
-        addc("    span = my_doc[start-3:end+3]")
+        ' Up to three extra tokens on each side show the phrase with some context.
+        addc("    span = my_doc[max(start-3,0):end+3]")
         addc("    print(f'The phrase is       :   {span.text}')")
         addc("    print(f'It starts at        :   {start}    and ends at   : {end}')")
         addc("    print('----------------------------------------')    ")
@@ -468,7 +468,7 @@ Partial Public Class Main
         End If
 
         Dim file
-        file = Trim(TextBox2.Text)
+        file = pytext(Trim(TextBox2.Text))
 
         Dim text
         text = Trim(TextBox3.Text)
@@ -509,8 +509,8 @@ Partial Public Class Main
         addc("###############################")
         addc("# STEP 1 : Data Reading. .   ")
         addc("")
-        ' The file and column names are placed inside single-quoted Python literals, so they must
-        ' not contain a single quote; the path is read relative to where the script runs.
+        ' The file name is escaped for its single-quoted Python literal, and the column name must
+        ' not contain a single quote; a bare file name is read relative to where the script runs.
         addc("data = pd.read_csv('" & file & "')")
         addc("")
         addc("print(f'Data Shape is {data.shape}')")

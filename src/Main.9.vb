@@ -40,7 +40,7 @@ Partial Public Class Main
             Exit Sub
         End If
 
-        Dim file = Trim(TextBox10.Text)
+        Dim file = pytext(Trim(TextBox10.Text))
         Dim col = Trim(TextBox9.Text)
         ' CInt rounds to even, so "1.5" gives 2, "2.5" gives 2 and "3.7" gives 4.
         Dim Comp = CStr(CInt(Val(Trim(TextBox6.Text))))
@@ -547,7 +547,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub TKFinishCmd_Click(sender As Object, e As EventArgs) Handles TKFinishCmd.Click
         addc("")
-        addc("master.title('" & Trim(TKFormTitleTxt.Text) & "')")
+        addc("master.title('" & pytext(Trim(TKFormTitleTxt.Text)) & "')")
         addc("master.deiconify()")
         addc("master.focus()")
         addc("master.mainloop()")

@@ -50,11 +50,18 @@ Partial Public Class Main
                 Exit Do
             End If
         Loop
+        objreader.Close()
 
 
         ' Val reads the leading number in the text and gives 0 for blank or non-numeric input, so
         ' an empty box previews from the first line of the file.
         coln = Val(coltxt.Text)
+        ' The preview reads lines(coln + 1) to lines(coln + 6), which must stay inside the array.
+        If coln < 0 Or coln + 6 > 100000 Then
+            MsgBox("Skip rows is not right")
+            coltxt.Focus()
+            Exit Sub
+        End If
 
         ' LastIndexOf is zero-based and Mid is one-based, hence +2: one to convert, one to step
         ' past the backslash. For "C:\data\a.csv" the index is 7 and Mid from 9 gives "a.csv".
@@ -1031,7 +1038,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
-        classifier("sklearn.discriminant_analysis", "LinearDiscriminantAnalysis", "n_components=3 ,solver='svd'",
+        classifier("sklearn.discriminant_analysis", "LinearDiscriminantAnalysis", "solver='svd'",
                    "solver='svd', shrinkage=None, priors=None, n_components=None, store_covariance=False, tol=0.0001", True)
     End Sub
 

@@ -32,6 +32,10 @@ Module Module1
 
         Main.libtxt.Text = Main.libtxt.Text + vbNewLine + z
     End Function
+    'to put text inside a quoted Python string : backslashes and apostrophes are escaped
+    Function pytext(ByVal t As String) As String
+        Return Replace(Replace(t, "\", "\\"), "'", "\'")
+    End Function
     Function FolderName(ByVal f As String)
         ' "C:\data\img" gives "img".
         Return f.Split("\"c, "/"c).Last

@@ -111,7 +111,7 @@ Public Class modelsfrm
 
             If Trim(models(i)) = "LDA" Then
                 addl("from sklearn.discriminant_analysis import LinearDiscriminantAnalysis")
-                addc("LDAModel_ = LinearDiscriminantAnalysis(n_components=3 ,solver='svd')")
+                addc("LDAModel_ = LinearDiscriminantAnalysis(solver='svd')")
                 selectedclassifiers(i) = "('LDAModel',LDAModel_)"
             End If
 

@@ -53,6 +53,9 @@ Public Class CheckTests
         Assert.Contains("GridSearchModel = GridSearchCV(SelectedModel,SelectedParameters, cv = 2,return_train_score=True)", Code)
         Assert.Contains("RandomizedSearchModel = RandomizedSearchCV(SelectedModel,SelectedParameters, cv = 2,return_train_score=True)", Code)
         Assert.Contains("PipelineModel = Pipeline(steps)", Code)
+        ' The example pipeline ends in a regressor, so probabilities are only offered as a comment.
+        Assert.Contains("#y_pred_proba = PipelineModel.predict_proba(X_test)", Code)
+        Assert.DoesNotContain(vbCrLf & "y_pred_proba", Code)
         Assert.Contains("from sklearn.pipeline import Pipeline", Libs)
     End Sub
 End Class

@@ -82,6 +82,21 @@ Public Class DictionaryTests
                 Assert.StartsWith("import pandas as pd" & vbCrLf & "data = pd.read_csv(""houses.csv"")", m.projectstxt.Text)
                 Assert.Equal("4  Lines", m.linestxt.Text)
             End Sub)
+
+        ' An empty project shows no code.
+        Dim empty = Path.Combine(Application.StartupPath, "Data", "Projects", "Regression", "Houses", "Empty Model")
+        Directory.CreateDirectory(empty)
+        File.WriteAllText(Path.Combine(empty, "0.cod"), "")
+        Try
+            Run(Sub()
+                    m.readprojs()
+                    m.Tree.SelectedNode = m.Tree.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Regression").Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Empty Model")
+                    Assert.Equal("", m.projectstxt.Text)
+                End Sub)
+        Finally
+            Directory.Delete(empty, True)
+            Run(Sub() m.readprojs())
+        End Try
     End Sub
 
     <Fact>
@@ -98,6 +113,7 @@ Public Class DictionaryTests
                                  Click(m.Button80)
                              End Sub)
         Assert.EndsWith("Projects/Classification/Flowers/Iris Model/0.cod", shown)
+        Assert.DoesNotContain("0.cod", OpenFiles)
 
         ' An empty search changes nothing; after Delete, Browse has nothing to show.
         shown = Revealed(Sub()

@@ -55,7 +55,7 @@ Public Class GraphTests
         Dim c = Code()
         Assert.Contains("plt.pie(SelectedData,labels=SelectedLabels,explode =ExplodeData,startangle=0,", c)
         Assert.Contains("plt.bar(XGraph,yGraph,width=0.5,color='r',alpha=0.5)", c)
-        Assert.Contains("plt.hist(SelectedData, bins=60, normed=False, alpha=1, color ='r',", c)
+        Assert.Contains("plt.hist(SelectedData, bins=60, density=False, alpha=1, color ='r',", c)
         Assert.Contains("plt.hist2d(XGraph, yGraph, bins = 20, cmap ='Blues')", c)
         Assert.Contains("plt.hexbin(XGraph, yGraph, gridsize=5, cmap ='Blues')", c)
     End Sub

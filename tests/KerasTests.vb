@@ -36,7 +36,7 @@ Public Class KerasTests
                         "        ])", Code)
         Assert.Contains("KerasModel.compile(optimizer ='adam',loss='sparse_categorical_crossentropy',metrics=['accuracy'])", Code)
         Assert.Contains("KerasModel.fit(X_train, y_train, epochs=5)", Code)
-        Assert.Contains("ModelLoss, ModelAccuracy = KerasModel.evaluate(X_train, y_train)", Code)
+        Assert.Contains("ModelLoss, ModelAccuracy = KerasModel.evaluate(X_test, y_test)", Code)
         Assert.True(m.KRstartcmd.Enabled)
         Assert.False(m.KRapplycmd.Enabled)
         Assert.False(m.KRdensecmd.Enabled)

@@ -66,6 +66,18 @@ Public Class LoadTests
             End Sub)
         Assert.Equal({"Select File . . "}, Messages)
         Assert.DoesNotContain("read_csv", Code)
+
+        ' A negative number of rows to skip says so and opens nothing.
+        OnDialog = Sub(f) Click(CType(f, ML_2.DataFileDetails).backcmd)
+        Run(Sub()
+                m.pathtxt.Text = csv
+                m.coltxt.Text = "-1"
+                Click(m.pathcmd)
+                m.coltxt.Text = ""
+            End Sub)
+        Assert.Equal({"Select File . . ", "Skip rows is not right"}, Messages)
+        Assert.DoesNotContain("read_csv", Code)
+        OnDialog = Nothing
     End Sub
 
     <Fact>

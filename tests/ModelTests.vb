@@ -50,6 +50,10 @@ Public Class ModelTests
         Assert.Contains("VotingClassifierModel = VotingClassifier(estimators=[('DTModel',DTModel_)], voting='hard')", Code)
         Assert.DoesNotContain("SVC", Code)
         Assert.True(UI.Main.Enabled)
+
+        ' LDA keeps its default number of components, which fits data with few classes.
+        Vote("LDA")
+        Assert.Contains("LDAModel_ = LinearDiscriminantAnalysis(solver='svd')", Code)
     End Sub
 
     <Fact>
@@ -82,6 +86,7 @@ Public Class ModelTests
         Assert.Contains("LogisticRegressionModel = LogisticRegression(solver='lbfgs', multi_class='multinomial',random_state=33)", Code)
         Assert.Contains("SGDClassifierModel = SGDClassifier(loss='log', penalty='l2', max_iter=10000, tol=1e-5, random_state=33)", Code)
         Assert.Contains("QuadraticDiscriminantAnalysisModel = QuadraticDiscriminantAnalysis()", Code)
+        Assert.Contains("LinearDiscriminantAnalysisModel = LinearDiscriminantAnalysis(solver='svd')", Code)
         Assert.Contains("DecisionTreeClassifierModel = DecisionTreeClassifier(criterion = 'entropy',max_depth=3,random_state = 33)", Code)
         Assert.Contains("MLPClassifierModel = MLPClassifier(solver='lbfgs',hidden_layer_sizes=(100, 3),learning_rate='constant',activation='tanh',random_state=33)", Code)
         Assert.Contains("y_pred_prob = KNeighborsClassifierModel.predict_proba(X_test)", Code)

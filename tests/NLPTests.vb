@@ -23,6 +23,19 @@ Public Class NLPTests
         Assert.Contains("with open('notes.txt','r') as txt :", Code)
         Assert.Contains("import PyPDF2", Libs)
         Assert.Contains("pdf_file = open('book.pdf','rb')", Code)
+
+        ' Backslashes and apostrophes in a path or a text are escaped in the Python strings.
+        Run(Sub()
+                m.nlpr_filetxt.Text = "C:\docs\notes"
+                m.nlpr_texttxt.Text = "it's C:\temp"
+                Click(m.nlpr_writecmd)
+                Click(m.nlp_readcmd)
+                m.nlpr_pdftexttxt.Text = "C:\books\book.pdf"
+                Click(m.nlpr_readpdfcmd)
+            End Sub)
+        Assert.Contains("this_file = open('C:\\docs\\notes.txt','w+')" & vbCrLf & "this_file.write('\nit\'s C:\\temp')", Code)
+        Assert.Contains("with open('C:\\docs\\notes.txt','r') as txt :", Code)
+        Assert.Contains("pdf_file = open('C:\\books\\book.pdf','rb')", Code)
     End Sub
 
     <Fact>
@@ -89,7 +102,7 @@ Public Class NLPTests
                 m.TextBox9.Text = "text"
                 m.TextBox6.Text = "5"
                 Click(m.Button128)
-                m.TextBox2.Text = "news.csv"
+                m.TextBox2.Text = "C:\data\news.csv"
                 m.TextBox3.Text = "body"
                 m.TextBox5.Text = "1"
                 Click(m.Button129)
@@ -99,6 +112,7 @@ Public Class NLPTests
             End Sub)
         Assert.Contains("NMFModel = NMF(n_components=5,random_state=42)", Code)
         Assert.Contains("random_word_id = random.randint(0,len(TFModel.get_feature_names()) - 1)", Code)
+        Assert.Contains("data = pd.read_csv('C:\\data\\news.csv')", Code)
         Assert.Contains("LDAModel = LatentDirichletAllocation(n_components=4,random_state=42)", Code)
         Assert.Contains("random_word_id = random.randint(0,len(CVModel.get_feature_names()) - 1)", Code)
     End Sub

@@ -59,6 +59,25 @@ Public Class TkinterTests
         Assert.Matches("ThisCheck\d+\.grid\(row=0,column=0,padx=10,pady=10\)\r\n", Code)
         Assert.Matches("ThisOption\d+\.grid\(row=0,column=1,padx=10,pady=10\)\r\n", Code)
 
+        ' A frame, then a button, then the frame again: the frame is the one that moves. A title
+        ' with an apostrophe stays one Python string.
+        Run(Sub()
+                m.TKFrameO.Checked = True
+                m.TKWTXT.Text = "200" : m.TKHTXT.Text = "100" : m.TKXTXT.Text = "0" : m.TKYTXT.Text = "0"
+                Click(m.TKShowCmd)
+                m.TKButO.Checked = True
+                Click(m.TKShowCmd)
+                m.TKFrameO.Checked = True
+                m.TKXTXT.Text = "40"
+                m.TKNameTXT.Text = "Ann's"
+                Click(m.TKShowCmd)
+                Click(m.TKAddCmd)
+            End Sub)
+        Assert.Equal(New Point(40, 0), Preview.Controls.OfType(Of GroupBox).Last.Location)
+        Assert.Equal("Ann's", Preview.Controls.OfType(Of GroupBox).Last.Text)
+        Assert.Equal(New Point(0, 0), Preview.Controls.OfType(Of Button).Last.Location)
+        Assert.Matches("ThisFrame\d+=t\.LabelFrame\(master,text='Ann\\'s',width=200,height =100\)", Code)
+
         ' A list: shown, placed and on the grid's next cell.
         Run(Sub()
                 m.TKListO.Checked = True

@@ -29,6 +29,8 @@ Module UI
 
     Private Sub Start()
         Dim t As New Thread(Sub()
+                                ' The user's system culture writes numbers with a decimal comma.
+                                Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("de-DE")
                                 Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
                                 AddHandler watch.Tick, AddressOf Answering
                                 watch.Start()
@@ -96,6 +98,14 @@ Module UI
         Click(Main.deletecmd)
         Messages.Clear()
     End Sub
+
+    ''' <summary>The files this process holds open, as /proc lists them.</summary>
+    Function OpenFiles() As String
+        Dim ls = Process.Start(New ProcessStartInfo("ls", "-l /proc/" & Process.GetCurrentProcess.Id & "/fd") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim files = ls.StandardOutput.ReadToEnd
+        ls.WaitForExit()
+        Return files
+    End Function
 
     Function Code() As String
         Return Main.codetxt.Text

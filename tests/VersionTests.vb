@@ -61,5 +61,6 @@ Public Class VersionTests
         Assert.Equal(data, m.Label1.ForeColor)
         Assert.Equal(1, Messages.Count)
         Assert.Contains("NEWER Version of the software , which is version (1.1)", Messages(0))
+        Assert.DoesNotContain("Data/Settings/", OpenFiles)
     End Sub
 End Class
