@@ -5,9 +5,9 @@ Public Class DataFileDetails
         addl("import pandas as pd")
         addc("#reading data")
 
-        ' With no delimiter chosen pandas uses its default. A backslash is doubled inside the
-        ' Python string.
-        Dim sep As String = If(dtxt.Text = "", "", " , sep = '" & Replace(dtxt.Text, "\", "\\") & "'")
+        ' With no delimiter chosen pandas uses its default. The delimiter is escaped for the
+        ' Python string, so a backslash is doubled.
+        Dim sep As String = If(dtxt.Text = "", "", " , sep = '" & pytext(dtxt.Text) & "'")
         If coln = 0 Then
             addc("data = pd.read_csv('" + fnamelbl.Text + "'" + sep + ")")
         Else
