@@ -10,7 +10,7 @@ Partial Public Class Main
   Dim AllFiles() As String
   Dim Folder1() As String
   Dim Folder2() As String
-  Dim Filess() As String
+  Dim ProjNames() As String
   Dim Parents(,) As String
   Dim PICCASE As Integer
   Dim LASTPATH As String
@@ -123,15 +123,15 @@ Partial Public Class Main
   End Sub
 
 
-  Sub legend(xx As String)
+  Sub legend(loc As String)
     ' Each call replaces the previous legend text instead of adding to it.
     legendtxt = ""
     legendtxt += vbNewLine + "#----------------------------------------------------"
     legendtxt += vbNewLine & "#Adding Legend Box"
     legendtxt += vbNewLine & "#SelectedLabels = ['Data 1','Data 2','Data 3','Data 4','Data 5','Data 6']"
-    ' xx goes inside single quotes as a matplotlib loc name. SelectedLabels is commented out in
+    ' loc goes inside single quotes as a matplotlib loc name. SelectedLabels is commented out in
     ' the output, so the user's script must define it.
-    legendtxt += vbNewLine & "plt.legend(labels=SelectedLabels,loc ='" & xx & "',frameon=True)"
+    legendtxt += vbNewLine & "plt.legend(labels=SelectedLabels,loc ='" & loc & "',frameon=True)"
 
 
   End Sub
@@ -190,7 +190,7 @@ Partial Public Class Main
 
   End Sub
 
-  Private Sub TreeView1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles Tree.AfterSelect
+  Private Sub Tree_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles Tree.AfterSelect
     Nodelbl.Text = Tree.SelectedNode.Text
     projectstxt.Text = ""
     linestxt.Text = ""
@@ -198,8 +198,8 @@ Partial Public Class Main
 
     Dim f As Object
     Dim lastfile As String
-    Dim THE12 As Object
-    Dim XX As Object
+    Dim FilesTxt As Object
+    Dim LineTxt As Object
     For f = 1 To 100000
       ' AllFiles is filled from index 1 with no gaps, so the first blank entry marks the end of
       ' the list.
@@ -217,16 +217,16 @@ Partial Public Class Main
     pleasewaitcmd.Visible = True
     ' DoEvents lets the wait button paint before the file read blocks the UI.
     Application.DoEvents()
-    THE12 = My.Computer.FileSystem.OpenTextFileReader(lastfile)
+    FilesTxt = My.Computer.FileSystem.OpenTextFileReader(lastfile)
     LASTPATH = lastfile
     ' Lines are joined with CrLf, so the text has no trailing newline.
-    projectstxt.Text = THE12.ReadLine
-    Do While Not THE12.EndOfStream
-      XX = THE12.ReadLine
-      projectstxt.Text = projectstxt.Text & vbCrLf & XX
+    projectstxt.Text = FilesTxt.ReadLine
+    Do While Not FilesTxt.EndOfStream
+      LineTxt = FilesTxt.ReadLine
+      projectstxt.Text = projectstxt.Text & vbCrLf & LineTxt
 
     Loop
-    THE12.Close()
+    FilesTxt.Close()
     Clipboard.Clear()
     ' Clipboard.SetText rejects an empty string, so an empty project is not copied.
     If projectstxt.Text <> "" Then Clipboard.SetText(projectstxt.Text)
@@ -255,7 +255,7 @@ Partial Public Class Main
     For F = 1 To 10000
       Folder1(F) = ""
       Folder2(F) = ""
-      Filess(F) = ""
+      ProjNames(F) = ""
     Next
 
     For F0 = 1 To 1000
@@ -282,12 +282,12 @@ Partial Public Class Main
 
         For Each dir4 In Directory.GetDirectories(dir3)
           childNode2.Nodes.Add(FolderName(dir4))
-          ' The same index F ties AllFiles, Folder1, Folder2 and Filess together for one project.
+          ' The same index F ties AllFiles, Folder1, Folder2 and ProjNames together for one project.
           F += 1
           AllFiles(F) = dir4
           Folder1(F) = FolderName(dir2)
           Folder2(F) = FolderName(dir3)
-          Filess(F) = FolderName(dir4)
+          ProjNames(F) = FolderName(dir4)
 
         Next
 
@@ -357,33 +357,33 @@ Partial Public Class Main
       If AllFiles(f) = "" Then Exit For
 
       If My.Computer.FileSystem.FileExists(AllFiles(f) & "\0.cod") = False Then
-        GoTo ME22
+        GoTo NextProject
       End If
 
 
-      Dim THE12 As Object
-      THE12 = My.Computer.FileSystem.OpenTextFileReader(AllFiles(f) & "\0.cod")
-      Do While Not THE12.EndOfStream
-        Dim xx As Object = THE12.ReadLine
+      Dim FilesTxt As Object
+      FilesTxt = My.Computer.FileSystem.OpenTextFileReader(AllFiles(f) & "\0.cod")
+      Do While Not FilesTxt.EndOfStream
+        Dim LineTxt As Object = FilesTxt.ReadLine
         Dim i As Object
         ' The bound is line length minus query length plus one, so a line shorter than the query
         ' is skipped. For example, the line "abcde" with the query "cd" tests start positions 1 to
         ' 4, and the match is found at 3.
-        For i = 1 To Val(Val(Len(xx)) - lenn + 1)
+        For i = 1 To Len(LineTxt) - lenn + 1
           ' Both sides are lower-cased, so the match ignores case, and the query is trimmed to the
           ' same length as lenn.
-          If Mid(LCase(xx), i, lenn) = LCase(Trim(projectssearch.Text)) Then
+          If Mid(LCase(LineTxt), i, lenn) = LCase(Trim(projectssearch.Text)) Then
             ProjLst.Items.Add(FolderName(AllFiles(f)))
             ' Jumping out lists each project at most once and stops reading the rest of its file.
-            THE12.Close()
-            GoTo ME22
+            FilesTxt.Close()
+            GoTo NextProject
           End If
         Next
 
 
       Loop
-      THE12.Close()
-ME22:
+      FilesTxt.Close()
+NextProject:
 
     Next
     pleasewaitcmd.Visible = False
@@ -433,15 +433,15 @@ ME22:
 
   End Sub
 
-  Sub addsearch(xx As String)
+  Sub addsearch(entry As String)
     Dim i As Object
     For i = 0 To Searchlst.Items.Count - 1
       ' Items are stored trimmed, so the input is trimmed before comparing to keep duplicates out.
-      If Trim(xx) = Searchlst.Items(i) Then
+      If Trim(entry) = Searchlst.Items(i) Then
         Exit Sub
       End If
     Next
-    Searchlst.Items.Add(Trim(xx))
+    Searchlst.Items.Add(Trim(entry))
   End Sub
 
 
@@ -484,17 +484,17 @@ ME22:
       Exit Sub
     End If
 
-    Dim tt As Object
-    Dim ff As Object
+    Dim FilesTxt As Object
+    Dim LineTxt As Object
 
-    tt = My.Computer.FileSystem.OpenTextFileReader(cfile)
-    ff = tt.ReadLine
-    ctxt.Text = ff
-    Do While Not tt.EndOfStream
-      ff = tt.ReadLine
-      ctxt.Text = ctxt.Text & vbCrLf & ff
+    FilesTxt = My.Computer.FileSystem.OpenTextFileReader(cfile)
+    LineTxt = FilesTxt.ReadLine
+    ctxt.Text = LineTxt
+    Do While Not FilesTxt.EndOfStream
+      LineTxt = FilesTxt.ReadLine
+      ctxt.Text = ctxt.Text & vbCrLf & LineTxt
     Loop
-    tt.Close()
+    FilesTxt.Close()
 
     ' Clipboard.SetText rejects an empty string, so an empty sample stops here. The picture and
     ' PICCASE are then left unchanged.

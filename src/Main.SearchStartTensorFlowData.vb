@@ -15,14 +15,14 @@ Partial Public Class Main
     Private Sub Searchlst_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles Searchlst.SelectedIndexChanged
         DELCODE()
 
-        Dim ffffff As Object
+        Dim CodFile As Object
         ' Searchlst.Text holds "category\entry" as added by searchcmd_Click.
-        ffffff = DictFile & "\" & Searchlst.Text & "\0.cod"
+        CodFile = DictFile & "\" & Searchlst.Text & "\0.cod"
         ' If 0.cod is missing, the view stays as DELCODE left it.
-        If My.Computer.FileSystem.FileExists(ffffff) = True Then Else Exit Sub
+        If My.Computer.FileSystem.FileExists(CodFile) = True Then Else Exit Sub
 
         Dim FilesTxt As Object
-        FilesTxt = My.Computer.FileSystem.OpenTextFileReader(ffffff)
+        FilesTxt = My.Computer.FileSystem.OpenTextFileReader(CodFile)
 
         Dim LineTxt As Object
         LineTxt = FilesTxt.readline
@@ -42,17 +42,17 @@ Partial Public Class Main
         Clipboard.SetText(ctxt.Text)
 
 
-        Dim FFF As Object
+        Dim xpic As Object
 
-        FFF = DictFile & "\" & Searchlst.Text & "\0.jpg"
+        xpic = DictFile & "\" & Searchlst.Text & "\0.jpg"
         ' A .jpg is preferred and a .png is the fallback. Neither existing leaves the default
         ' picture.
-        If My.Computer.FileSystem.FileExists(FFF) = True Then Else FFF = DictFile & "\" & Searchlst.Text & "\0.png"
+        If My.Computer.FileSystem.FileExists(xpic) = True Then Else xpic = DictFile & "\" & Searchlst.Text & "\0.png"
 
-        If My.Computer.FileSystem.FileExists(FFF) = True Then Else Exit Sub
+        If My.Computer.FileSystem.FileExists(xpic) = True Then Else Exit Sub
 
         If pic.Image IsNot Nothing Then pic.Image.Dispose()
-        pic.Image = Image.FromFile(Path.GetFullPath(FFF))
+        pic.Image = Image.FromFile(Path.GetFullPath(xpic))
 
         ' PICCASE becomes 2 only after a picture loaded here, and DELCODE sets it back to 0.
         PICCASE = 2
@@ -68,28 +68,26 @@ Partial Public Class Main
 
         ' This is the length of the trimmed search text, which is also the text each window is
         ' compared against.
-        LetterNo = Val(Len(Trim(stxt.Text)))
+        LetterNo = Len(Trim(stxt.Text))
 
-        Dim nnnnn, Line, STR, CodFile As Object
-        Dim AFTERCOMPARE As Object
-        For Each ord As String In IO.Directory.GetDirectories(DictFile)
+        Dim ItemName, Pos, LineTxt, CodFile As Object
+        For Each sector As String In IO.Directory.GetDirectories(DictFile)
             ' A folder named "0", at either level, is never listed as a result.
-            If Not (FolderName(ord) = "0") Then
-                For Each ffffff As String In IO.Directory.GetDirectories(ord)
-                    If Not (FolderName(ffffff) = "0") Then
-                        nnnnn = FolderName(ffffff)
+            If Not (FolderName(sector) = "0") Then
+                For Each item As String In IO.Directory.GetDirectories(sector)
+                    If Not (FolderName(item) = "0") Then
+                        ItemName = FolderName(item)
                         ' Tries every window of LetterNo characters. For the name "keras" (5) and
                         ' the search "ras" (3), positions 1 to 3 are tried. A search longer than
                         ' the name gives an upper bound below 1, so the loop does not run. An
                         ' empty search gives LetterNo 0, and Mid returns "" at every position, so
                         ' every folder matches.
-                        For Line = 1 To Val(Val(Len(nnnnn)) - LetterNo + 1)
-                            AFTERCOMPARE = LCase(nnnnn)
-                            If Mid(AFTERCOMPARE, Line, LetterNo) = LCase(Trim(stxt.Text)) Then
+                        For Pos = 1 To Len(ItemName) - LetterNo + 1
+                            If Mid(LCase(ItemName), Pos, LetterNo) = LCase(Trim(stxt.Text)) Then
                                 ' Entries have the form "category\entry", relative to DictFile.
                                 ' Searchlst_SelectedIndexChanged_1 joins them back onto DictFile
                                 ' to find 0.cod.
-                                addsearch(FolderName(ord) & "\" & FolderName(ffffff))
+                                addsearch(FolderName(sector) & "\" & FolderName(item))
                                 ' One hit is enough, so the name is added at most once in this
                                 ' pass. The content pass below may add it again.
                                 Exit For
@@ -106,11 +104,11 @@ Partial Public Class Main
 
         ' Content search runs only when chk is ticked and reads every line of each 0.cod.
         If chk.Checked = True Then
-            For Each ord As String In IO.Directory.GetDirectories(DictFile)
-                If Not (FolderName(ord) = "0") Then
-                    For Each ffffff As String In IO.Directory.GetDirectories(ord)
-                        If Not (FolderName(ffffff) = "0") Then
-                            CodFile = ffffff & "\0.cod"
+            For Each sector As String In IO.Directory.GetDirectories(DictFile)
+                If Not (FolderName(sector) = "0") Then
+                    For Each item As String In IO.Directory.GetDirectories(sector)
+                        If Not (FolderName(item) = "0") Then
+                            CodFile = item & "\0.cod"
                             If My.Computer.FileSystem.FileExists(CodFile) = True Then
 
                                 Dim FilesTxt As Object
@@ -119,11 +117,10 @@ Partial Public Class Main
 
                                 Do Until FilesTxt.EndOfStream()
 
-                                    STR = FilesTxt.readline
-                                    For Line = 1 To Val(Val(Len(STR)) - LetterNo + 1)
-                                        AFTERCOMPARE = LCase(STR)
-                                        If Mid(AFTERCOMPARE, Line, LetterNo) = LCase(Trim(stxt.Text)) Then
-                                            addsearch(FolderName(ord) & "\" & FolderName(ffffff))
+                                    LineTxt = FilesTxt.readline
+                                    For Pos = 1 To Len(LineTxt) - LetterNo + 1
+                                        If Mid(LCase(LineTxt), Pos, LetterNo) = LCase(Trim(stxt.Text)) Then
+                                            addsearch(FolderName(sector) & "\" & FolderName(item))
                                             ' This leaves only the character scan. The Do loop
                                             ' goes on with the next line, so addsearch is called
                                             ' once for every matching line of the file.
@@ -142,7 +139,7 @@ Partial Public Class Main
         End If
 
         ' Singular wording for exactly one result.
-        If Val(Searchlst.Items.Count) = 1 Then
+        If Searchlst.Items.Count = 1 Then
             lbl.Text = "1 Item .. "
         Else
 
@@ -168,11 +165,11 @@ Partial Public Class Main
         ' name a missing 0.cod.
         LASTPATH = ""
 
-        Dim i, Filters, LINE As Object
-        ' Filess, Folder1 and Folder2 are parallel arrays read from index 1. The first match wins,
-        ' and with no match ll1 and ll2 keep their old text.
+        Dim i, CodFile, LineTxt As Object
+        ' ProjNames, Folder1 and Folder2 are parallel arrays read from index 1. The first match
+        ' wins, and with no match ll1 and ll2 keep their old text.
         For i = 1 To 10000 Step 1
-            If ProjLst.Text = Filess(i) Then
+            If ProjLst.Text = ProjNames(i) Then
                 ll1.Text = Folder1(i)
                 ll2.Text = Folder2(i)
 
@@ -188,22 +185,22 @@ Partial Public Class Main
             ' Matching is by folder name only, trimmed on both sides.
             If Trim(ProjLst.Text) = Trim(FolderName(AllFiles(i))) Then
                 projectstxt.Text = ""
-                Filters = AllFiles(i) & "\0.cod"
-                LASTPATH = Filters
+                CodFile = AllFiles(i) & "\0.cod"
+                LASTPATH = CodFile
 
                 ' projectstxt is already cleared, so a missing 0.cod leaves it blank.
-                If My.Computer.FileSystem.FileExists(Filters) Then Else Exit For
+                If My.Computer.FileSystem.FileExists(CodFile) Then Else Exit For
                 pleasewaitcmd.Visible = True
                 ' Lets the wait button paint before the file is read.
                 Application.DoEvents()
                 Dim FilesTxt As Object
-                FilesTxt = My.Computer.FileSystem.OpenTextFileReader(Filters)
+                FilesTxt = My.Computer.FileSystem.OpenTextFileReader(CodFile)
 
                 ' The first line is read on its own so the text does not start with a newline.
                 projectstxt.Text = FilesTxt.readline
                 Do Until FilesTxt.endofstream()
-                    LINE = FilesTxt.readline
-                    projectstxt.Text = projectstxt.Text & vbNewLine & LINE
+                    LineTxt = FilesTxt.readline
+                    projectstxt.Text = projectstxt.Text & vbNewLine & LineTxt
 
                 Loop
                 FilesTxt.Close()
@@ -233,7 +230,7 @@ Partial Public Class Main
         DictFile = appPath & "\Data\Code Dictionary"
         ProjFiles = appPath & "\Data\Projects"
         ' The sizes are the bounds that readprojs, GetFolder and the project lookups loop to.
-        ReDim AllFiles(100000), Folder1(10000), Folder2(10000), Filess(10000), Parents(10000, 2)
+        ReDim AllFiles(100000), Folder1(10000), Folder2(10000), ProjNames(10000), Parents(10000, 2)
         cols = {"", "b", "g", "y", "c", "m", "k", "w"}
 
         chkexistance()
@@ -247,20 +244,20 @@ Partial Public Class Main
     ''' Any missing folder or file shows the message and End terminates the whole process.
     ''' </summary>
     Public Sub chkexistance()
-        If My.Computer.FileSystem.DirectoryExists(appPath & "\Data\") Then Else GoTo pls
+        If My.Computer.FileSystem.DirectoryExists(appPath & "\Data\") Then Else GoTo MissingData
 
-        If My.Computer.FileSystem.DirectoryExists(appPath & "\Data\Code Dictionary\") Then Else GoTo pls
-        If My.Computer.FileSystem.DirectoryExists(appPath & "\Data\Projects\") Then Else GoTo pls
-        If My.Computer.FileSystem.DirectoryExists(appPath & "\Data\Settings\") Then Else GoTo pls
+        If My.Computer.FileSystem.DirectoryExists(appPath & "\Data\Code Dictionary\") Then Else GoTo MissingData
+        If My.Computer.FileSystem.DirectoryExists(appPath & "\Data\Projects\") Then Else GoTo MissingData
+        If My.Computer.FileSystem.DirectoryExists(appPath & "\Data\Settings\") Then Else GoTo MissingData
 
-        If My.Computer.FileSystem.FileExists(appPath & "\Data\Code Dictionary\0.jpg") Then Else GoTo pls
-        If My.Computer.FileSystem.FileExists(appPath & "\Data\Settings\Drawings.dll") Then Else GoTo pls
-        If My.Computer.FileSystem.FileExists(appPath & "\Data\Settings\Frames.dll") Then Else GoTo pls
+        If My.Computer.FileSystem.FileExists(appPath & "\Data\Code Dictionary\0.jpg") Then Else GoTo MissingData
+        If My.Computer.FileSystem.FileExists(appPath & "\Data\Settings\Drawings.dll") Then Else GoTo MissingData
+        If My.Computer.FileSystem.FileExists(appPath & "\Data\Settings\Frames.dll") Then Else GoTo MissingData
 
 
 
         Exit Sub
-pls:
+MissingData:
         MsgBox("it looks you have missing data files , please visit ( https://downloads.example/mlhelper) to download the complete program & data . . ")
         End
     End Sub
@@ -270,93 +267,89 @@ pls:
     ''' Frames.dll is the data version. Both are read as text.
     ''' </summary>
     Public Sub Check_Version()
-        Dim MNN, bb, vers
-        MNN = appPath & "\Data\Settings\"
+        Dim SettingsPath, DataVersion, SoftwareVersion
+        SettingsPath = appPath & "\Data\Settings\"
 
-        DataFile = MNN & "Drawings.dll"
+        DataFile = SettingsPath & "Drawings.dll"
         Dim objReader As StreamReader
         objReader = My.Computer.FileSystem.OpenTextFileReader(DataFile)
-        vers = objReader.ReadLine()
+        SoftwareVersion = objReader.ReadLine()
         objReader.Close()
 
-        Label18.Text = "Software : " & vers
+        Label18.Text = "Software : " & SoftwareVersion
 
 
-        DataFile = MNN & "Frames.dll"
+        DataFile = SettingsPath & "Frames.dll"
         objReader = My.Computer.FileSystem.OpenTextFileReader(DataFile)
-        bb = objReader.ReadLine()
+        DataVersion = objReader.ReadLine()
         objReader.Close()
 
-        Label1.Text = "Data : " & bb
+        Label1.Text = "Data : " & DataVersion
 
         ' The online check runs only on days 5, 10, 15, 20 and 25, or when CheckNow has been set
         ' by clicking a version label.
-        If CheckNow = True Or Val(Today.Day) = 5 Or Val(Today.Day) = 10 Or Val(Today.Day) = 15 Or Val(Today.Day) = 20 Or Val(Today.Day) = 25 Then Else Exit Sub
-        ' From here, any network or file error jumps to lb and ends the check silently. The labels
-        ' were already filled above.
-        On Error GoTo lb
+        If CheckNow = True Or Today.Day = 5 Or Today.Day = 10 Or Today.Day = 15 Or Today.Day = 20 Or Today.Day = 25 Then Else Exit Sub
+        ' From here, any network or file error jumps to CheckFailed and ends the check silently. The
+        ' labels were already filled above.
+        On Error GoTo CheckFailed
         Dim url As Object
-        Dim FF As Object
+        Dim Answer As Object
 
         ' DownloadFile throws if the target exists and overwrite is not requested, so the old copy
         ' is deleted first.
-        If My.Computer.FileSystem.FileExists(MNN & "Keys.dll") Then My.Computer.FileSystem.DeleteFile(MNN & "Keys.dll")
+        If My.Computer.FileSystem.FileExists(SettingsPath & "Keys.dll") Then My.Computer.FileSystem.DeleteFile(SettingsPath & "Keys.dll")
         url = System.Configuration.ConfigurationManager.AppSettings("UpdateServer") & "Software_Version.txt"
-        My.Computer.Network.DownloadFile(url, MNN & "Keys.dll")
+        My.Computer.Network.DownloadFile(url, SettingsPath & "Keys.dll")
 
-        If My.Computer.FileSystem.FileExists(MNN & "Sizes.dll") Then My.Computer.FileSystem.DeleteFile(MNN & "Sizes.dll")
+        If My.Computer.FileSystem.FileExists(SettingsPath & "Sizes.dll") Then My.Computer.FileSystem.DeleteFile(SettingsPath & "Sizes.dll")
         url = System.Configuration.ConfigurationManager.AppSettings("UpdateServer") & "Data_Version.txt"
-        My.Computer.Network.DownloadFile(url, MNN & "Sizes.dll")
+        My.Computer.Network.DownloadFile(url, SettingsPath & "Sizes.dll")
 
 
-        DataFile = MNN & "Keys.dll"
+        DataFile = SettingsPath & "Keys.dll"
         objReader = My.Computer.FileSystem.OpenTextFileReader(DataFile)
-        Dim SOFTWAREVERSIONASOINURL As Object
-        SOFTWAREVERSIONASOINURL = objReader.ReadLine()
+        Dim OnlineSoftwareVersion As Object
+        OnlineSoftwareVersion = objReader.ReadLine()
         objReader.Close()
         ' This is a plain string comparison. Any difference, not only a higher version, counts as
         ' newer.
-        If SOFTWAREVERSIONASOINURL <> vers Then
+        If OnlineSoftwareVersion <> SoftwareVersion Then
 
             Label18.ForeColor = Color.Red
-            FF = MsgBox("There is a NEWER Version of the software , which is version (" & SOFTWAREVERSIONASOINURL & ")" & vbNewLine & vbNewLine & "it`s recommended to update it quickly . .  " & vbNewLine & vbNewLine & "Would you like to update it now  ? ", MsgBoxStyle.YesNo)
+            Answer = MsgBox("There is a NEWER Version of the software , which is version (" & OnlineSoftwareVersion & ")" & vbNewLine & vbNewLine & "it`s recommended to update it quickly . .  " & vbNewLine & vbNewLine & "Would you like to update it now  ? ", MsgBoxStyle.YesNo)
             ' Yes opens the download page and End stops the program. No goes on to the data check.
-            If FF = MsgBoxResult.Yes Then
+            If Answer = MsgBoxResult.Yes Then
                 MsgBox("Software will be closed right now & will direct you to the program webpage " & vbNewLine & vbNewLine & "Please download the new one & use it")
-                Dim URLLLLLLL As Object
-                URLLLLLLL = "https://downloads.example/mlhelper"
-                System.Diagnostics.Process.Start(URLLLLLLL)
+                System.Diagnostics.Process.Start("https://downloads.example/mlhelper")
                 End
-            ElseIf FF = MsgBoxResult.No Then
+            ElseIf Answer = MsgBoxResult.No Then
             End If
         End If
 
-        DataFile = MNN & "Sizes.dll"
+        DataFile = SettingsPath & "Sizes.dll"
         objReader = My.Computer.FileSystem.OpenTextFileReader(DataFile)
-        Dim DATAVERSIONASOINURL As Object
-        DATAVERSIONASOINURL = objReader.ReadLine()
+        Dim OnlineDataVersion As Object
+        OnlineDataVersion = objReader.ReadLine()
         objReader.Close()
 
-        If DATAVERSIONASOINURL <> bb Then
+        If OnlineDataVersion <> DataVersion Then
 
             Label1.ForeColor = Color.Red
 
 
-            FF = MsgBox("There is a NEWER Version of the DATA , which is version (" & DATAVERSIONASOINURL & ")" & vbNewLine & vbNewLine & "it`s recommended to update it quickly . .  " & vbNewLine & vbNewLine & "Would you like to update it now  ? ", MsgBoxStyle.YesNo)
-            If FF = MsgBoxResult.Yes Then
+            Answer = MsgBox("There is a NEWER Version of the DATA , which is version (" & OnlineDataVersion & ")" & vbNewLine & vbNewLine & "it`s recommended to update it quickly . .  " & vbNewLine & vbNewLine & "Would you like to update it now  ? ", MsgBoxStyle.YesNo)
+            If Answer = MsgBoxResult.Yes Then
                 MsgBox("Software will be closed right now & will direct you to the program webpage " & vbNewLine & vbNewLine & "Please download the new one & use it")
-                Dim URLLLLLLL As Object
-                URLLLLLLL = "https://downloads.example/mlhelper"
-                System.Diagnostics.Process.Start(URLLLLLLL)
+                System.Diagnostics.Process.Start("https://downloads.example/mlhelper")
                 End
-            ElseIf FF = MsgBoxResult.No Then
+            ElseIf Answer = MsgBoxResult.No Then
                 ' No ends the check here.
                 Exit Sub
             End If
 
         End If
         Exit Sub
-lb:
+CheckFailed:
 
     End Sub
 
