@@ -570,10 +570,7 @@ Partial Public Class Main
 
     End Sub
 
-    ''' <summary>
-    ''' Handles TKCheckO, despite its name.
-    ''' </summary>
-    Private Sub TKSpinO_CheckedChanged(sender As Object, e As EventArgs) Handles TKCheckO.CheckedChanged
+    Private Sub TKCheckO_CheckedChanged(sender As Object, e As EventArgs) Handles TKCheckO.CheckedChanged
         TKNameTXT.Text = "Check"
         TKWTXT.Text = 100
 

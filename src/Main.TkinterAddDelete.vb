@@ -21,101 +21,101 @@ Partial Public Class Main
         ' branch runs and nothing is hidden.
         TKDelCmd.Enabled = False
 
-        Dim QQ As Object
+        Dim ctl As Object
 
         ' The branches differ only in which tag is matched and which TKAddNew flag is cleared; the
         ' checked type picks both.
         If TKFrameO.Checked = True Then
 
-            For Each QQ In TForm.Controls
+            For Each ctl In TForm.Controls
                 ' Val turns each Tag into a number, so a non-numeric Tag counts as 0; every
                 ' control whose number equals TKGroupTag is hidden, not only the first match.
-                If Val(QQ.Tag) = TKGroupTag Then
-                    ' QQ is Object, so this late-bound call needs Option Strict Off; the control
+                If Val(ctl.Tag) = TKGroupTag Then
+                    ' ctl is Object, so this late-bound call needs Option Strict Off; the control
                     ' stays on TForm and keeps its entry in TKItemsLst, so later code can still
                     ' name it as a parent.
-                    QQ.visible = False
+                    ctl.visible = False
                     TKAddNewGroup = False
                 End If
             Next
 
         ElseIf TKButO.Checked = True Then
 
-            For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = TKButtonTag Then
-                    QQ.visible = False
+            For Each ctl In TForm.Controls
+                If Val(ctl.Tag) = TKButtonTag Then
+                    ctl.visible = False
                     TKAddNewButton = False
                 End If
             Next
 
         ElseIf TKLabO.Checked = True Then
 
-            For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = TKLabelTag Then
-                    QQ.visible = False
+            For Each ctl In TForm.Controls
+                If Val(ctl.Tag) = TKLabelTag Then
+                    ctl.visible = False
                     TKAddNewLabel = False
                 End If
             Next
 
         ElseIf TKTexO.Checked = True Then
 
-            For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = TKTexTag Then
-                    QQ.visible = False
+            For Each ctl In TForm.Controls
+                If Val(ctl.Tag) = TKTexTag Then
+                    ctl.visible = False
                     TKAddNewTex = False
                 End If
             Next
 
         ElseIf TKScrollO.Checked = True Then
 
-            For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = TKScrollTag Then
-                    QQ.visible = False
+            For Each ctl In TForm.Controls
+                If Val(ctl.Tag) = TKScrollTag Then
+                    ctl.visible = False
                     TKAddNewScroll = False
                 End If
             Next
 
         ElseIf TKComboO.Checked = True Then
 
-            For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = TKComboTag Then
-                    QQ.visible = False
+            For Each ctl In TForm.Controls
+                If Val(ctl.Tag) = TKComboTag Then
+                    ctl.visible = False
                     TKAddNewCombo = False
                 End If
             Next
 
         ElseIf TKListO.Checked = True Then
 
-            For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = TKListTag Then
-                    QQ.visible = False
+            For Each ctl In TForm.Controls
+                If Val(ctl.Tag) = TKListTag Then
+                    ctl.visible = False
                     TKAddNewList = False
                 End If
             Next
 
         ElseIf TKCheckO.Checked = True Then
 
-            For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = TKCheckTag Then
-                    QQ.visible = False
+            For Each ctl In TForm.Controls
+                If Val(ctl.Tag) = TKCheckTag Then
+                    ctl.visible = False
                     TKAddNewCheck = False
                 End If
             Next
 
         ElseIf TKOptionO.Checked = True Then
 
-            For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = TKOptionTag Then
-                    QQ.visible = False
+            For Each ctl In TForm.Controls
+                If Val(ctl.Tag) = TKOptionTag Then
+                    ctl.visible = False
                     TKAddNewOption = False
                 End If
             Next
 
         ElseIf TKImageO.Checked = True Then
 
-            For Each QQ In TForm.Controls
-                If Val(QQ.Tag) = TKImageTag Then
-                    QQ.visible = False
+            For Each ctl In TForm.Controls
+                If Val(ctl.Tag) = TKImageTag Then
+                    ctl.visible = False
                     TKAddNewImage = False
                 End If
             Next

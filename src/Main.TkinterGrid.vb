@@ -58,7 +58,7 @@ Partial Public Class Main
             addc(ThisC & "=t.LabelFrame(" & Trim(TKItemsLst.Text) & ",text='" & pytext(Trim(TKNameTXT.Text)) & "',width=" & Val(TKWTXT.Text) & ",height =" & Val(TKHTXT.Text) & ")")
             ' TKGridX and TKGridY count from 1, but Tkinter rows and columns count from 0, so each
             ' is reduced by one.
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             ' Listing the new name makes it available as a parent for later widgets.
             TKItemsLst.Items.Add(ThisC)
@@ -82,7 +82,7 @@ Partial Public Class Main
             ' example, width 180 becomes 20 and height 40 becomes 2. CInt rounds halves to even,
             ' so 4.5 becomes 4.
             addc(ThisC & "=t.Button(" & Trim(TKItemsLst.Text) & ",text='" & pytext(Trim(TKNameTXT.Text)) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ",command=" & ThisFunction & ",relief=ThisRel,bitmap=ThisImage)")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
             TKAddNewButton = False
@@ -92,7 +92,7 @@ Partial Public Class Main
             addc("")
             addc("# Adding Label . . ")
             addc(ThisC & "=t.Label(" & Trim(TKItemsLst.Text) & ",text='" & pytext(Trim(TKNameTXT.Text)) & "',width=" & CInt(Val(TKWTXT.Text) / 9) & ",height=" & CInt(Val(TKHTXT.Text) / 20) & ")")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
             TKAddNewLabel = False
@@ -112,7 +112,7 @@ Partial Public Class Main
             addc("")
             addc("# Adding Text . . ")
             addc(ThisC & "=t.Entry(" & Trim(TKItemsLst.Text) & ",text= '" & pytext(Trim(TKNameTXT.Text)) & "',textvariable=" & ThisVar & ")")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
             TKAddNewTex = False
@@ -128,7 +128,7 @@ Partial Public Class Main
             addc("")
             addc("# Adding ProgressBar . . ")
             addc(ThisC & "=tkinter.ttk.Progressbar(" & Trim(TKItemsLst.Text) & ",orient='horizontal',length=500,maximum=25,value=0)")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             addc("#" & ThisC & ".start()")
             TKItemsLst.Items.Add(ThisC)
@@ -145,7 +145,7 @@ Partial Public Class Main
             addc("")
             addc("# Adding ComboBox . . ")
             addc(ThisC & "=tkinter.ttk.Combobox(" & Trim(TKItemsLst.Text) & ",values=ThisList" & TKComboCounter & ")")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             addc("")
             addc("#InputString = '#######'")
@@ -161,7 +161,7 @@ Partial Public Class Main
             addc(ThisC & "=t.Listbox(" & Trim(TKItemsLst.Text) & ")")
             addc("for item in range(20):")
             addc("    " & ThisC & ".insert(t.END, item)")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             addc("#OutputString = " & ThisC & ".get(t.ACTIVE)")
             TKItemsLst.Items.Add(ThisC)
@@ -181,7 +181,7 @@ Partial Public Class Main
             addc("")
             addc("# Adding CheckBox . . ")
             addc(ThisC & "=t.Checkbutton(" & Trim(TKItemsLst.Text) & ", text='" & pytext(TKNameTXT.Text) & "',variable = " & ThisVar & ",command=" & ThisFunction & ")")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
             TKAddNewCheck = False
@@ -201,7 +201,7 @@ Partial Public Class Main
             addc("# Adding OptionBox . . ")
             ' Each option gets its counter as its value, so no two options share a value.
             addc(ThisC & "=t.Radiobutton(" & Trim(TKItemsLst.Text) & ", text='" & pytext(TKNameTXT.Text) & "',variable = " & ThisVar & ",value=" & TKOptionCounter & ",command=" & ThisFunction & ")")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
             TKAddNewOption = False
@@ -215,7 +215,7 @@ Partial Public Class Main
             addc("# Adding Image . . ")
             addc("ThisPicture" & TKImageCounter & " = ImageTk.PhotoImage(Image.open(r'**************'))")
             addc(ThisC & "=t.Label(" & Trim(TKItemsLst.Text) & ",image=ThisPicture" & TKImageCounter & ",width=" & CInt(Val(TKWTXT.Text)) & ",height=" & CInt(Val(TKHTXT.Text)) & ")")
-            addc(ThisC & ".grid(row=" & Val(TKGridX - 1) & ",column=" & Val(TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
+            addc(ThisC & ".grid(row=" & (TKGridX - 1) & ",column=" & (TKGridY - 1) & ",padx=" & Val(TKPadXTXT.Text) & ",pady=" & Val(TKPadYTXT.Text) & ")")
             addc("")
             TKItemsLst.Items.Add(ThisC)
             TKAddNewImage = False

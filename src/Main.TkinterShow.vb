@@ -191,25 +191,25 @@ Partial Public Class Main
                 End If
             ElseIf TKScrollO.Checked Then
                 ' No title is set for a ProgressBar, here or in the update loop.
-                Dim ThisSorll As New ProgressBar
+                Dim ThisScroll As New ProgressBar
                 If TKAddNewScroll = False Then
-                    ThisSorll.BringToFront()
-                    ThisSorll.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
-                    ThisSorll.BringToFront()
-                    ThisSorll.Width = Val(TKWTXT.Text)
-                    ThisSorll.BringToFront()
-                    ThisSorll.Height = Val(TKHTXT.Text)
-                    ThisSorll.BringToFront()
+                    ThisScroll.BringToFront()
+                    ThisScroll.Location = New Point(Val(TKXTXT.Text), Val(TKYTXT.Text))
+                    ThisScroll.BringToFront()
+                    ThisScroll.Width = Val(TKWTXT.Text)
+                    ThisScroll.BringToFront()
+                    ThisScroll.Height = Val(TKHTXT.Text)
+                    ThisScroll.BringToFront()
                     TKTagCounter += 1
                     TKScrollTag = TKTagCounter
-                    ThisSorll.BringToFront()
-                    ThisSorll.Tag = TKScrollTag
-                    ThisSorll.BringToFront()
-                    ThisSorll.Visible = True
-                    ThisSorll.BringToFront()
-                    TForm.Controls.Add(ThisSorll)
+                    ThisScroll.BringToFront()
+                    ThisScroll.Tag = TKScrollTag
+                    ThisScroll.BringToFront()
+                    ThisScroll.Visible = True
+                    ThisScroll.BringToFront()
+                    TForm.Controls.Add(ThisScroll)
                     TKAddNewScroll = True
-                    ThisSorll.BringToFront()
+                    ThisScroll.BringToFront()
                 Else
                     For Each ctl In TForm.Controls
                         If Val(ctl.Tag) = TKScrollTag Then
