@@ -39,7 +39,7 @@ Partial Public Class Main
   Private Sub Button68_Click(sender As Object, e As EventArgs) Handles Button68.Click
     addl("import matplotlib.pyplot as plt")
 
-    sizz()
+    figuresize()
 
     ' The cmap list goes inside a Python triple-quoted string, so it is inert text in the
     ' generated script.
@@ -84,7 +84,7 @@ Partial Public Class Main
   Private Sub Button71_Click(sender As Object, e As EventArgs) Handles Button71.Click
     addl("import matplotlib.pyplot as plt")
 
-    sizz()
+    figuresize()
 
     If okdetails = True Then
       addc("")

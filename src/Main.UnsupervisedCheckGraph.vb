@@ -1,8 +1,6 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    ' preprocessing (cont) ===============================================================================
-
     ''' <summary>
     ''' These three fields are read by the plot and scatter snippets. legendtxt and limittxt are
     ''' emitted verbatim after the series, and cols supplies one color per series starting at index
@@ -24,7 +22,7 @@ Partial Public Class Main
     Friend WithEvents addstylecmd As Button
 
 
-    ' models (cont) ======================================================================================
+    ' models ======================================================================================
 
     ' clustring -----------------------------------------
 
@@ -697,7 +695,7 @@ Partial Public Class Main
         ' The figure header is emitted before the series. In the generated script, plt.figure
         ' starts a new figure, so placing it after the plot calls would leave the drawn lines on
         ' an earlier figure and show an empty one.
-        Call sizz()
+        Call figuresize()
 
         ' Val reads only the leading number, so "3abc" gives 3 and "abc" or an empty box gives 0,
         ' which this check rejects. A fraction such as 2.5 passes and draws two series, because
@@ -707,7 +705,7 @@ Partial Public Class Main
             Call addc("#Defining Data")
             ' The feature column is i - 1 because Python indexing starts at 0 while the loop
             ' starts at 1. The first series therefore becomes "XGraph = X_train[:,0]".
-            Call addc("XGraph = X_train[:," & Val(i - 1) & "]")
+            Call addc("XGraph = X_train[:," & (i - 1) & "]")
             Call addc("yGraph = y_train")
             Call addc("")
             Call addc("#----------------------------------------------------")
@@ -749,27 +747,24 @@ Partial Public Class Main
 
         Call addl("import matplotlib.pyplot as plt")
 
-        Dim theexp As String
-        ' The combo text is trimmed and placed inside single quotes as a style name. In the
-        ' generated script, plt.style.use only affects artists created after it runs, so it has to
-        ' sit above the graph snippets it should style.
-        theexp = "plt.style.use('" & Trim(stylecom.Text) & "')"
-
         Call addc("")
         Call addc("#----------------------------------------------------")
         Call addc("# Adjusting Style . .  :  ")
 
-        Call addc(theexp)
+        ' The combo text is trimmed and placed inside single quotes as a style name. In the
+        ' generated script, plt.style.use only affects artists created after it runs, so it has to
+        ' sit above the graph snippets it should style.
+        Call addc("plt.style.use('" & Trim(stylecom.Text) & "')")
 
     End Sub
 
     ' size 
 
-    Sub sizz()
+    Sub figuresize()
 
-        ' sizz writes a shared figure header for the line, scatter, bar and histogram snippets: a
-        ' 7 by 4 inch figure plus a default title and axis labels. The pie snippet writes its own
-        ' size line instead.
+        ' figuresize writes a shared figure header for the line, scatter, bar and histogram
+        ' snippets: a 7 by 4 inch figure plus a default title and axis labels. The pie snippet
+        ' writes its own size line instead.
         Call addc("")
         Call addc("#----------------------------------------------------")
         Call addc("# Adjusting Figure Size . .  :  ")
@@ -792,14 +787,14 @@ Partial Public Class Main
 
         Call addl("import matplotlib.pyplot as plt")
 
-        Call sizz()
+        Call figuresize()
 
         ' The loop has the same column and color indexing as the line plot: column i - 1 and color
         ' cols(i). An entry of 2 scatters columns 0 and 1.
         For i = 1 To Val(itemstxt.Text) Step 1
             Call addc("#----------------------------------------------------")
             Call addc("#Defining Data")
-            Call addc("XGraph = X_train[:," & Val(i - 1) & "]")
+            Call addc("XGraph = X_train[:," & (i - 1) & "]")
             Call addc("yGraph = y_train")
             Call addc("")
             Call addc("#----------------------------------------------------")
@@ -852,7 +847,7 @@ Partial Public Class Main
 
         Call addl("import matplotlib.pyplot as plt")
 
-        Call sizz()
+        Call figuresize()
 
         Call addc("")
         Call addc("#----------------------------------------------------")
@@ -873,7 +868,7 @@ Partial Public Class Main
 
         Call addl("import matplotlib.pyplot as plt")
 
-        Call sizz()
+        Call figuresize()
 
         Call addc("")
         Call addc("#----------------------------------------------------")
