@@ -514,12 +514,12 @@ Partial Public Class Main
         End If
 
         ' Lines gives one entry per typed line, whichever line break the box uses.
-        Dim zz As String() = nlpr_texttxt.Lines
+        Dim TextLines As String() = nlpr_texttxt.Lines
 
-        For xl = 0 To UBound(zz)
+        For xl = 0 To UBound(TextLines)
             ' Each line is written with a leading '\n', so the file content begins with a newline.
             ' Spaces at both ends of each line are removed.
-            addc("this_file.write('\n" & pytext(Trim(zz(xl))) & "')")
+            addc("this_file.write('\n" & pytext(Trim(TextLines(xl))) & "')")
 
         Next
 

@@ -162,14 +162,12 @@ Partial Public Class Main
 
     ''' <summary>
     ''' Rebuilds the clipboard on every edit of the code box: imports first, then the body, so a
-    ''' paste gives a script in runnable order. The vbCrLf between them keeps longtx non-empty even
-    ''' when both boxes are empty, which Clipboard.SetText requires.
+    ''' paste gives a script in runnable order. The vbCrLf between them keeps the text non-empty
+    ''' even when both boxes are empty, which Clipboard.SetText requires.
     ''' </summary>
     Private Sub codetxt_TextChanged(sender As Object, e As EventArgs) Handles codetxt.TextChanged
-        Dim longtx As String
-        longtx = libtxt.Text & vbCrLf & codetxt.Text
         Clipboard.Clear()
-        Clipboard.SetText(longtx)
+        Clipboard.SetText(libtxt.Text & vbCrLf & codetxt.Text)
     End Sub
 
     Private Sub deletecmd_Click(sender As Object, e As EventArgs) Handles deletecmd.Click

@@ -308,9 +308,9 @@ Partial Public Class Main
         addc("#########################")
         addc("# STEP 5 : Writing The GDO Object : ")
         addc("")
-        ' Val followed by CStr rewrites the typed step in normalised form, for example "0.50"
-        ' becomes "0.5". Trailing non-numeric text is dropped.
-        addc("GDOObject= tf.train.GradientDescentOptimizer(" & CStr(Val(steptxt.Text)) & ").minimize(diff)")
+        ' Val rewrites the typed step in normalised form, for example "0.50" becomes "0.5".
+        ' Trailing non-numeric text is dropped.
+        addc("GDOObject= tf.train.GradientDescentOptimizer(" & Val(steptxt.Text) & ").minimize(diff)")
         addc("")
         addc("")
 
@@ -321,7 +321,7 @@ Partial Public Class Main
         addc("sess.run(tf.global_variables_initializer())")
         ' CInt rounds to the nearest whole number with ties to even. For example, 10.5 gives 10
         ' and 11.5 gives 12.
-        addc("for n in range(" & CStr(CInt(Val(iterationstxt.Text))) & ") : ")
+        addc("for n in range(" & CInt(Val(iterationstxt.Text)) & ") : ")
         addc("       sess.run(GDOObject)")
         addc("")
         addc("")
@@ -451,9 +451,9 @@ Partial Public Class Main
         If Val(LCEpochstxt.Text) <= 0 Then
             ' The batch size was already checked to be positive, but CInt can still round a value
             ' below 0.5 to 0.
-            addc("input_func = tf.estimator.inputs.pandas_input_fn(x = X_train, y = y_train, batch_size = " & CStr(CInt(Val(LCBatchtxt.Text))) & ", num_epochs = None , shuffle = True)")
+            addc("input_func = tf.estimator.inputs.pandas_input_fn(x = X_train, y = y_train, batch_size = " & CInt(Val(LCBatchtxt.Text)) & ", num_epochs = None , shuffle = True)")
         Else
-            addc("input_func = tf.estimator.inputs.pandas_input_fn(x = X_train, y = y_train, batch_size = " & CStr(CInt(Val(LCBatchtxt.Text))) & ", num_epochs = " & CStr(CInt(Val(LCEpochstxt.Text))) & " , shuffle = True)")
+            addc("input_func = tf.estimator.inputs.pandas_input_fn(x = X_train, y = y_train, batch_size = " & CInt(Val(LCBatchtxt.Text)) & ", num_epochs = " & CInt(Val(LCEpochstxt.Text)) & " , shuffle = True)")
         End If
 
         addc("")
@@ -468,7 +468,7 @@ Partial Public Class Main
         addc("# STEP 6 : Training . .   ")
         addc("")
         ' The steps value is rounded with CInt in the same way as the batch size.
-        addc("model.train(input_fn = input_func, steps = " & CStr(CInt(Val(LCStepstxt.Text))) & ")")
+        addc("model.train(input_fn = input_func, steps = " & CInt(Val(LCStepstxt.Text)) & ")")
         addc("")
         addc("")
         addc("#########################")
@@ -499,14 +499,14 @@ Partial Public Class Main
         If Val(LRBatchtxt.Text) <= 0 Then
             Return "0"
         Else
-            Return CStr(CInt(Val(LRBatchtxt.Text)))
+            Return CInt(Val(LRBatchtxt.Text))
         End If
     End Function
     Public Function DNNRBatchFN() As String
         If Val(DNNRBatchtxt.Text) <= 0 Then
             Return "0"
         Else
-            Return CStr(CInt(Val(DNNRBatchtxt.Text)))
+            Return CInt(Val(DNNRBatchtxt.Text))
         End If
     End Function
 
@@ -518,7 +518,7 @@ Partial Public Class Main
         If Val(LREpochtxt.Text) <= 0 Then
             Return "None"
         Else
-            Return CStr(CInt(Val(LREpochtxt.Text)))
+            Return CInt(Val(LREpochtxt.Text))
         End If
     End Function
 
@@ -526,7 +526,7 @@ Partial Public Class Main
         If Val(DNNREpochtxt.Text) <= 0 Then
             Return "None"
         Else
-            Return CStr(CInt(Val(DNNREpochtxt.Text)))
+            Return CInt(Val(DNNREpochtxt.Text))
         End If
     End Function
 End Class

@@ -36,14 +36,12 @@ Partial Public Class Main
 
         Dim objreader As StreamReader
         objreader = My.Computer.FileSystem.OpenTextFileReader(DataFile)
-        Dim S As String
         Dim c As Integer = 0
         ' Reading stops at end of file or after the 100000th line, whichever comes first; an empty
         ' file leaves c at 0.
         Do While objreader.EndOfStream = False
             c = c + 1
-            S = objreader.ReadLine
-            lines(c) = S
+            lines(c) = objreader.ReadLine
             ' The check comes after the store, so the 100000th line still lands in lines(100000),
             ' the last slot, and nothing is written past it.
             If c = 100000 Then
